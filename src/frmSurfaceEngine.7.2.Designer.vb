@@ -1,0 +1,4 @@
+Partial Class frmSurfaceEngine
+    Inherits System.Windows.Forms.Form
+
+End Class
