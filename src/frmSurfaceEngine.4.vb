@@ -5,8 +5,6 @@ Imports System.Data.OleDb
 Partial Public Class frmSurfaceEngine
     Inherits System.Windows.Forms.Form
 
-    Private PrintString As String
-
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
@@ -17,161 +15,6 @@ Partial Public Class frmSurfaceEngine
     Friend WithEvents txtSearch As System.Windows.Forms.TextBox
     Friend WithEvents lblSearchResult As System.Windows.Forms.Label
     Friend WithEvents lblWebApps As System.Windows.Forms.Label
-
-    Private Sub SearchProcessChemistry()
-        Dim SQLStg, OQ As String
-        Dim QResults As New OleDbDataAdapter
-        Dim dt As New DataTable
-        Dim cn As New OleDbConnection
-        cn.ConnectionString = dbcs
-        cn.Open()
-        ' Both sides go through UCASE and SearchString is already upper-cased, so matching ignores
-        ' case. INSTR gives 0 when the text is absent and the position otherwise, so any nonzero
-        ' result counts as true in the OR chain. An empty search string makes INSTR return a
-        ' nonzero position, so every row with a non-null field matches.
-        SQLStg = "SELECT DISTINCT(P.ID), " _
-            + " P.TYPE, " _
-            + " P.USES, " _
-            + " P.CONTROL " _
-            + "   FROM  PLATING_SOLUTION P " _
-            + " WHERE " _
-            + "   INSTR(UCASE(P.TYPE),?) OR " _
-            + " INSTR(UCASE(P.USES),?) OR " _
-            + " INSTR(UCASE(P.MAKE_UP),?) OR " _
-            + " INSTR(UCASE(P.CONTROL),?) OR " _
-            + " INSTR(UCASE(P.ANODES),?) OR " _
-            + " INSTR(UCASE(P.AGITATION),?) OR " _
-            + " INSTR(UCASE(P.TANK),?) " _
-            + " ORDER BY P.ID "
-
-        Dim da As OleDbDataAdapter = New OleDbDataAdapter(SQLStg, cn)
-        ' OleDb binds "?" placeholders by position, not name, so the count here must equal the
-        ' seven placeholders in SQLStg; adding or removing a searched column means changing both.
-        For P = 1 To 7
-            da.SelectCommand.Parameters.AddWithValue("?", SearchString)
-        Next
-        da.Fill(dt)
-        For I = 0 To dt.Rows.Count - 1
-            ' Column 1 holds the source label that GetSearchData switches on, so this text must
-            ' match its Case exactly. Appending "" turns a DBNull field into an empty string.
-            dgvSearch.Rows.Add(dt.Rows(I)(0), "Process Chemistry", dt.Rows(I)(1) + "", dt.Rows(I)(2) + "", dt.Rows(I)(3) + "")
-        Next
-        cn.Close()
-        cn.Dispose()
-    End Sub
-
-    Private Sub SearchMetalFinishing()
-        Dim SQLStg, OQ As String
-        Dim QResults As New OleDbDataAdapter
-        Dim dt As New DataTable
-        Dim cn As New OleDbConnection
-        cn.ConnectionString = dbcs
-        cn.Open()
-        SQLStg = "SELECT ID, " _
-            + " PROCESS, " _
-            + " CATEGORY, " _
-            + " SUBJECT " _
-            + "   FROM  PROCESSES " _
-            + " WHERE " _
-            + " INSTR(UCASE(PROCESS),?) OR " _
-            + " INSTR(UCASE(CATEGORY),?) OR " _
-            + " INSTR(UCASE(SUBJECT),?) OR " _
-            + " INSTR(UCASE(PARAGRAPH),?)  " _
-            + " ORDER BY ID "
-
-        Dim da As OleDbDataAdapter = New OleDbDataAdapter(SQLStg, cn)
-        ' The four values fill the four positional placeholders in SQLStg.
-        For P = 1 To 4
-            da.SelectCommand.Parameters.AddWithValue("?", SearchString)
-        Next
-        da.Fill(dt)
-        For I = 0 To dt.Rows.Count - 1
-            ' Cell 2 is PROCESS and cell 3 is CATEGORY; GetSearchData reads them back in that
-            ' order.
-            dgvSearch.Rows.Add(dt.Rows(I)(0), "Metal Finishing Data", dt.Rows(I)(1) + "", dt.Rows(I)(2) + "", dt.Rows(I)(3) + "")
-        Next
-        cn.Close()
-        cn.Dispose()
-    End Sub
-    Private Sub btnSearch_Click(sender As System.Object, e As System.EventArgs)
-        SearchData()
-    End Sub
-
-    Private Sub SearchData()
-        ' Clearing once here lets each checked source append its matches, so the count below
-        ' covers all of them.
-        dgvSearch.Rows.Clear()
-        ' Set before any search runs, because the search methods read SearchString rather than the
-        ' text box.
-        SearchString = UCase(txtSearch.Text)
-        If chkChemicalAnalysis.Checked Then SearchChemicalAnalysis()
-
-        If chkProcessChemistry.Checked Then SearchProcessChemistry()
-        If chkMetalFinishing.Checked Then SearchMetalFinishing()
-        If dgvSearch.Rows.Count = 0 Then
-            lblSearchResult.Text = "Search for '" & txtSearch.Text & "' found no results!"
-            MsgBox("Search for '" & txtSearch.Text & "' found no results!", MsgBoxStyle.Information, "Search")
-        Else
-            lblSearchResult.Text = "Search for '" & txtSearch.Text & "' found " & dgvSearch.Rows.Count & " results!"
-        End If
-    End Sub
-
-    Private Sub SearchCheck()
-        ' With empty text nothing changes, so the button and box keep their previous state.
-        If txtSearch.Text <> "" Then
-            If Not chkChemicalAnalysis.Checked And Not chkMetalFinishing.Checked And Not chkProcessChemistry.Checked Then
-                btnSearch.Enabled = False
-                txtSearch.Enabled = False
-            Else
-                btnSearch.Enabled = True
-                txtSearch.Enabled = True
-            End If
-        End If
-    End Sub
-
-    Private Sub chkProcessChemistry_CheckedChanged(sender As Object, e As System.EventArgs)
-        SearchCheck()
-    End Sub
-
-    Private Sub chkChemicalAnalysis_CheckedChanged(sender As Object, e As System.EventArgs)
-        SearchCheck()
-    End Sub
-
-    Private Sub chkMetalFinishing_CheckedChanged(sender As Object, e As System.EventArgs)
-        SearchCheck()
-    End Sub
-
-    Private Sub txtSearch_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
-        ' Enter runs the same search as the button.
-        If e.KeyChar = Chr(13) Then SearchData()
-    End Sub
-
-    Private Sub GetSearchData()
-        ' Any failure, such as no current row or a detail query with no match, is swallowed.
-        ' Details load before HidePanels, so a failed load leaves the panels as they were.
-        Try
-            Dim strView As String = dgvSearch.CurrentRow.Cells(1).Value + ""
-            Select Case strView
-                Case "Process Chemistry"
-                    cboSolution.Text = dgvSearch.CurrentRow.Cells(2).Value + ""
-                    HidePanels()
-                    panSolutionMakeUp.Visible = True
-                Case "Metal Finishing Data"
-                    cboCategory.Text = dgvSearch.CurrentRow.Cells(3).Value + ""
-                    cboProcess.Text = dgvSearch.CurrentRow.Cells(2).Value + ""
-                    GetSearchMetalFinish()
-                    HidePanels()
-                    panMetalFinishing.Visible = True
-                Case "Chemical Analysis Methods"
-                    cboAnaProcess.Text = dgvSearch.CurrentRow.Cells(2).Value + ""
-                    cboAnaSolution.Text = dgvSearch.CurrentRow.Cells(3).Value + ""
-                    GetSearchAnalysis()
-                    HidePanels()
-                    panChemicalAnalysis.Visible = True
-            End Select
-        Catch ex As Exception
-        End Try
-    End Sub
 
     Private Sub GetSearchAnalysis()
         txtMethodInstruction.Text = ""
@@ -236,26 +79,26 @@ Partial Public Class frmSurfaceEngine
         End Try
     End Sub
 
-    Private Sub dgvSearch_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvSearch_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSearch.CellClick
         GetSearchData()
     End Sub
 
-    Private Sub btnCASearch_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnCASearch_Click(sender As System.Object, e As System.EventArgs) Handles btnCASearch.Click
         HidePanels()
         panSearch.Visible = True
     End Sub
 
-    Private Sub btnMFSearch_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnMFSearch_Click(sender As System.Object, e As System.EventArgs) Handles btnMFSearch.Click
         HidePanels()
         panSearch.Visible = True
     End Sub
 
-    Private Sub btnPCSearch_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnPCSearch_Click(sender As System.Object, e As System.EventArgs) Handles btnPCSearch.Click
         HidePanels()
         panSearch.Visible = True
     End Sub
 
-    Private Sub btnCAPrint_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnCAPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnCAPrint.Click
         PrintString = txtMethodInstruction.Text
     End Sub
 
@@ -263,7 +106,7 @@ Partial Public Class frmSurfaceEngine
 
     End Sub
 
-    Private Sub lblMoreData_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lblMoreData_Click(sender As System.Object, e As System.EventArgs) Handles lblMoreData.Click
         MsgBox("We are still adding data to the library and each update will include more data, but if you've got any specific requests please let us know info@finishinglibrary.example", _
                MsgBoxStyle.Information, "Data Library")
     End Sub
@@ -288,21 +131,7 @@ Partial Public Class frmSurfaceEngine
         lblWebApps.Visible = False
     End Sub
 
-    Private Sub frmSurfaceEngine_Click(sender As Object, e As System.EventArgs)
+    Private Sub frmSurfaceEngine_Click(sender As Object, e As System.EventArgs) Handles MyBase.Click
         HidePanels()
-    End Sub
-
-    'Form overrides dispose to clean up the component list.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Try
-            ' components is Nothing when the designer added no components, so it is checked before
-            ' disposing.
-            If disposing AndAlso components IsNot Nothing Then
-                components.Dispose()
-            End If
-        Finally
-            MyBase.Dispose(disposing)
-        End Try
     End Sub
 End Class

@@ -380,7 +380,7 @@ Partial Public Class frmSurfaceEngine
     Private Sub radTIn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radTIn.CheckedChanged
         CalculateVolume()
     End Sub
-    Private Sub txtADegC_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtADegC_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtADegC.KeyUp
         If Val(txtADegC.Text) > 99 Then txtADegC.Text = "99"
         If Val(txtADegC.Text) < -273 Then txtADegC.Text = "-273"
         txtADegF.Text = Format(Val(txtADegC.Text) * 1.8 + 32, "0.0")
@@ -513,17 +513,17 @@ Partial Public Class frmSurfaceEngine
         txtRkW.Text = Format(fRTC, sDecimal)
 
     End Sub
-    Private Sub txtRTC_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtRTC_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRTC.KeyUp
         If Val(txtRTC.Text) > 100 Then txtRTC.Text = "100"
         txtRTF.Text = Format(Val(txtRTC.Text) * 1.8 + 32, "0.0")
         CalculateVolume()
     End Sub
-    Private Sub txtRTF_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtRTF_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRTF.KeyUp
         If Val(txtRTF.Text) > 212 Then txtRTF.Text = "212"
         txtRTC.Text = Format((Val(txtRTF.Text) - 32) * 0.55555555556, "0.0")
         CalculateVolume()
     End Sub
-    Private Sub tbrTemp_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbrTemp_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbrTemp.Scroll
         txtRTC.Text = Format(tbrTemp.Value, "0.0")
         txtRTF.Text = Format(Val(txtRTC.Text) * 1.8 + 32, "0.0")
         CalculateVolume()

@@ -6,7 +6,7 @@ Partial Public Class frmSurfaceEngine
 
 #Region " Solution Make Up "
 
-    Private Sub tbrTime_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbrTime_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbrTime.Scroll
         Try
             ' TrackBar.Value is whole minutes, so the seconds part always shows 00. For example,
             ' 95 gives "1:35:00".
@@ -23,15 +23,15 @@ Partial Public Class frmSurfaceEngine
     End Sub
 #End Region
 #Region " Chemical Analysis "
-    Private Sub picChemicalAnalysis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picChemicalAnalysis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picChemicalAnalysis.Click
         Call HidePanels()
         panChemicalAnalysis.Visible = True
         lblMoreData.Visible = True
     End Sub
-    Private Sub picChemicalAnalysis_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picChemicalAnalysis_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picChemicalAnalysis.MouseEnter
         lblChemAnalysis.Visible = True
     End Sub
-    Private Sub picChemicalAnalysis_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picChemicalAnalysis_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picChemicalAnalysis.MouseLeave
         lblChemAnalysis.Visible = False
     End Sub
     Private Sub GetProcessTypes()
@@ -146,33 +146,33 @@ Partial Public Class frmSurfaceEngine
         dgvMethods.CurrentRow.Cells(7).Value & vbCrLf & vbCrLf & dgvMethods.CurrentRow.Cells(8).Value
         txtMethodInstruction.Text = Instruction
     End Sub
-    Private Sub cboAnaProcess_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboAnaProcess_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboAnaProcess.SelectedValueChanged
         Call GetProcessSolutions()
     End Sub
-    Private Sub cboAnaSolution_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboAnaSolution_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboAnaSolution.SelectedValueChanged
         Call GetMethods()
     End Sub
-    Private Sub dgvMethods_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub dgvMethods_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvMethods.CellClick
         txtMethodInstruction.Text = ""
         Call GetChemicalAnalysis()
     End Sub
 #End Region
 #Region " Metal Finishing "
-    Private Sub picMetalFinishing_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picMetalFinishing_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMetalFinishing.MouseEnter
         Call HideLabels()
         lblMetalFinishing.Visible = True
     End Sub
-    Private Sub picMetalFinishing_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picMetalFinishing_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMetalFinishing.MouseLeave
         lblMetalFinishing.Visible = False
     End Sub
-    Private Sub ShowLabelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowLabelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowLabelsToolStripMenuItem.Click
         Call ShowLabels()
     End Sub
     ''' <summary>
     ''' Reloads the element grid and clears its selection, then reloads the full, unfiltered
     ''' compound list.
     ''' </summary>
-    Private Sub btnResetElements_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnResetElements_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetElements.Click
         Call GetElements()
         ' Selection is cleared after the reload so no element appears chosen.
         For Each cell As DataGridViewCell In dgvElements.SelectedCells
@@ -253,12 +253,12 @@ Partial Public Class frmSurfaceEngine
         CP_Connection.Close()
         CP_Connection.Dispose()
     End Sub
-    Private Sub picMetalFinishing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picMetalFinishing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMetalFinishing.Click
         Call HidePanels()
         panMetalFinishing.Visible = True
         lblMoreData.Visible = True
     End Sub
-    Private Sub cboCategory_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboCategory_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCategory.SelectedValueChanged
         Call GetProcesses()
     End Sub
     Private Sub GetSubjects()
@@ -319,13 +319,13 @@ Partial Public Class frmSurfaceEngine
 
         End Try
     End Sub
-    Private Sub cboProcess_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboProcess_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboProcess.SelectedValueChanged
         Call GetSubjects()
     End Sub
-    Private Sub dgvSubject_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub dgvSubject_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvSubject.CellClick
         Call GetSubjectData()
     End Sub
-    Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem.Click
         Call HidePanels()
         panSearch.Visible = True
         lblMoreData.Visible = True
@@ -425,7 +425,7 @@ Partial Public Class frmSurfaceEngine
         MF_Connection.Close()
         MF_Connection.Dispose()
     End Sub
-    Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         Call SearchData()
         lblMoreData.Visible = True
     End Sub
@@ -470,16 +470,16 @@ Partial Public Class frmSurfaceEngine
             txtSearch.Enabled = True
         End If
     End Sub
-    Private Sub chkProcessChemistry_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkProcessChemistry_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProcessChemistry.CheckedChanged
         Call SearchCheck()
     End Sub
-    Private Sub chkChemicalAnalysis_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkChemicalAnalysis_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkChemicalAnalysis.CheckedChanged
         Call SearchCheck()
     End Sub
-    Private Sub chkMetalFinishing_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkMetalFinishing_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMetalFinishing.CheckedChanged
         Call SearchCheck()
     End Sub
-    Private Sub txtSearch_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSearch_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
         ' Enter (character 13) runs the search directly. Unlike btnSearch_Click, this path does
         ' not show lblMoreData.
         If e.KeyChar = Chr(13) Then

@@ -50,4 +50,84 @@ Partial Public Class frmSurfaceEngine
         End Try
     End Sub
 
+    Private Sub frmSurfaceEngine_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        HidePanels()
+        HideLabels()
+    End Sub
+
+    ''' <summary>
+    ''' Hides every content panel and moves it to the place and size where a panel shows, so the
+    ''' caller's Visible = True shows it there.
+    ''' </summary>
+    Private Sub HidePanels()
+        For Each pan As Panel In {panArea, panMetals, panSolutionMakeUp, panPeriodic, panElements, panPlating, panConvert, panRisk, panAbout, panRegister, panHeating, panChemicalAnalysis, panMetalFinishing, panSearch}
+            pan.Visible = False
+            pan.SetBounds(PanLeft, PanTop, PanWid, PanHei)
+        Next
+    End Sub
+
+    Private Function HoverLabels() As Label()
+        Return {lblSA, lblMet, lblProChem, lblChemAnalysis, lblMetalFinishing, lblPlatDep, lblEleProp, lblPerTab, lblConv, lblRisk, lblHeating}
+    End Function
+
+    Private Sub HideLabels()
+        For Each lbl As Label In HoverLabels()
+            lbl.Visible = False
+        Next
+    End Sub
+
+    Private Sub ShowLabels()
+        For Each lbl As Label In HoverLabels()
+            lbl.Visible = True
+        Next
+    End Sub
+
+    Private Sub GreyShapes()
+        For Each pic As PictureBox In {picPlate0, picCube0, picCylinder0, picDisc0, picSphere0, picCone0}
+            pic.Visible = True
+        Next
+        For Each pic As PictureBox In {picPlate, picCube, picCylinder, picDisc, picSphere, picCone}
+            pic.Visible = False
+        Next
+    End Sub
+
+    Private Sub GetConvertion()
+        Dim oDT As New DataTable()
+        Dim oCN As New OleDb.OleDbConnection()
+        oCN.ConnectionString = dbcs
+        oCN.Open()
+        Dim oAdapt As New OleDb.OleDbDataAdapter("SELECT  CONVERT  FROM  CONVERSION" & WhereClass & " ORDER BY CONVERT", oCN)
+        oAdapt.Fill(oDT)
+        oCN.Close()
+        oCN.Dispose()
+        lstConvert.Items.Clear()
+        For i = 0 To oDT.Rows.Count - 1
+            lstConvert.Items.Add(oDT.Rows(i)(0) + "")
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Lists the compounds of the element in the current dgvElements row, whose column 0 is the
+    ''' element's ID.
+    ''' </summary>
+    Private Sub GetCompounds()
+        Dim sql As String = "SELECT  ID,  COMPOUND,  FORMULA,  MOLAR_MASS    FROM  CHEMICAL_COMPOUNDS  WHERE ELEMENT_ID=?  ORDER BY COMPOUND"
+        Dim COM_DataTable As New DataTable
+        Dim COM_Connection As New OleDbConnection
+        COM_Connection.ConnectionString = dbcs
+        COM_Connection.Open()
+        Dim COM_DataAdapter As New OleDbDataAdapter(sql, COM_Connection)
+        COM_DataAdapter.SelectCommand.Parameters.AddWithValue("@ELEMENT_ID", dgvElements.CurrentRow.Cells(0).Value)
+        COM_DataAdapter.Fill(COM_DataTable)
+        dgvCompounds.DataSource = COM_DataTable
+        COM_Connection.Close()
+        COM_Connection.Dispose()
+        dgvCompounds.Columns(0).Visible = False
+        dgvCompounds.Columns(1).Width = 310
+        dgvCompounds.Columns(2).Width = 200
+        dgvCompounds.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        dgvCompounds.Columns(3).Width = 170
+        dgvCompounds.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+    End Sub
+
 End Class
