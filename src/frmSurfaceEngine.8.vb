@@ -53,6 +53,37 @@ Partial Public Class frmSurfaceEngine
     Private Sub frmSurfaceEngine_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         HidePanels()
         HideLabels()
+        ' Windows sizes a grid's rows to its cell font; Mono keeps them at 22 pixels and then
+        ' draws no text in a cell whose font does not fit, so the rows are made tall enough here.
+        For Each dgv As DataGridView In {dgvMetal, dgvElements, dgvCompounds, dgvRiskPhrases, dgvMethods, dgvSubject, dgvSearch}
+            dgv.RowTemplate.Height = dgv.DefaultCellStyle.Font.Height + 8
+        Next
+        GetMetals()
+        GetElements()
+        GetRisk()
+        GetProcessTypes()
+        GetCategories()
+        AddItems(cboSolution.Items, "SELECT  TYPE  FROM  PLATING_SOLUTION  ORDER BY TYPE")
+        cboClass.Items.Add("[All]")
+        AddItems(cboClass.Items, "SELECT  CLASS  FROM  CLASS  ORDER BY CLASS")
+        cboClass.Text = "[All]"
+    End Sub
+
+    ''' <summary>
+    ''' Adds the first column of each row that the query returns to a list's items.
+    ''' </summary>
+    Private Sub AddItems(ByVal items As IList, ByVal sql As String)
+        Dim oDT As New DataTable()
+        Dim oCN As New OleDb.OleDbConnection()
+        oCN.ConnectionString = dbcs
+        oCN.Open()
+        Dim oAdapt As New OleDb.OleDbDataAdapter(sql, oCN)
+        oAdapt.Fill(oDT)
+        oCN.Close()
+        oCN.Dispose()
+        For i = 0 To oDT.Rows.Count - 1
+            items.Add(oDT.Rows(i)(0) + "")
+        Next
     End Sub
 
     ''' <summary>
@@ -92,18 +123,8 @@ Partial Public Class frmSurfaceEngine
     End Sub
 
     Private Sub GetConvertion()
-        Dim oDT As New DataTable()
-        Dim oCN As New OleDb.OleDbConnection()
-        oCN.ConnectionString = dbcs
-        oCN.Open()
-        Dim oAdapt As New OleDb.OleDbDataAdapter("SELECT  CONVERT  FROM  CONVERSION" & WhereClass & " ORDER BY CONVERT", oCN)
-        oAdapt.Fill(oDT)
-        oCN.Close()
-        oCN.Dispose()
         lstConvert.Items.Clear()
-        For i = 0 To oDT.Rows.Count - 1
-            lstConvert.Items.Add(oDT.Rows(i)(0) + "")
-        Next
+        AddItems(lstConvert.Items, "SELECT  CONVERT  FROM  CONVERSION" & WhereClass & " ORDER BY CONVERT")
     End Sub
 
     ''' <summary>
