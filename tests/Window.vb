@@ -17,9 +17,34 @@ Friend Module Window
         GetType(frmSurfaceEngine).GetField(name, Members).SetValue(form, value)
     End Sub
 
-    Friend Function Open() As frmSurfaceEngine
-        Dim form As New frmSurfaceEngine
+    ''' <summary>
+    ''' Loads the window with its connection string pointed at the database that the build puts
+    ''' beside the tests, since the runner's StartupPath is not the program's folder.
+    ''' </summary>
+    Friend Function Open(Optional form As frmSurfaceEngine = Nothing) As frmSurfaceEngine
+        form = If(form, New frmSurfaceEngine)
+        SetField(form, "dbcs", "Data Source=" & IO.Path.Combine(TestContext.CurrentContext.TestDirectory, "Surface.Engine.dll"))
         form.Show()
         Return form
+    End Function
+
+    ''' <summary>
+    ''' Does what raises a message box, answers the box with the button that reads `button` and
+    ''' returns the box's caption, or Nothing when no box came.
+    ''' </summary>
+    Friend Function Answer(action As Action, Optional button As String = "OK") As String
+        Dim caption As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                                   If box Is Nothing Then Return
+                                   timer.Stop()
+                                   caption = box.Text
+                                   box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+                               End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return caption
     End Function
 End Module
