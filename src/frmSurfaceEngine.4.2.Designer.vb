@@ -83,6 +83,7 @@ Partial Class frmSurfaceEngine
         Me.cboTType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTType.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTType.FormattingEnabled = True
+        Me.cboTType.Items.AddRange(New Object() {"Metal - Single Skin, no lid", "Metal - Single Skin, with metal lid", "Metal - Single Skin, with plastic lid", "Metal - Single Skin, with insulated lid", "Metal - Lined, no lid", "Metal - Lined, with metal lid", "Metal - Lined, with plastic lid", "Metal - Lined, with insulated lid", "Plasitc - Single Skin, no lid", "Plasitc - Single Skin, with metal lid", "Plasitc - Single Skin, with plastic lid", "Plastic - Single Skin, with insulated lid", "Metal - Insulated, no lid", "Metal - Insulated, with metal lid", "Metal - Insulated, with plastic lid", "Metal - Insulated, with insulated lid", "Plastic - Insulated, no lid", "Plastic - Insulated, with metal lid", "Plastic - Insulated, with plastic lid", "Plastic - Insulated, with insulated lid"})
         Me.cboTType.Location = New System.Drawing.Point(396, 44)
         Me.cboTType.Name = "cboTType"
         Me.cboTType.Size = New System.Drawing.Size(376, 28)
@@ -251,7 +252,6 @@ Partial Class frmSurfaceEngine
         Me.btnCAPrint.TabIndex = 81
         Me.btnCAPrint.Text = "     Print"
         Me.btnCAPrint.UseVisualStyleBackColor = False
-        Me.btnCAPrint.Visible = False
         Me.btnCASearch.BackColor = System.Drawing.SystemColors.Control
         Me.btnCASearch.Image = CType(resources.GetObject("btnCASearch.Image"), System.Drawing.Image)
         Me.btnCASearch.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -100,10 +100,16 @@ Partial Public Class frmSurfaceEngine
 
     Private Sub btnCAPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnCAPrint.Click
         PrintString = txtMethodInstruction.Text
+        PrintData()
     End Sub
 
     Private Sub PrintData()
-
+        Dim doc As New System.Drawing.Printing.PrintDocument
+        AddHandler doc.PrintPage, Sub(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
+                                      e.Graphics.DrawString(PrintString, New Font("Microsoft Sans Serif", 10), Brushes.Black, e.MarginBounds)
+                                  End Sub
+        doc.Print()
+        doc.Dispose()
     End Sub
 
     Private Sub lblMoreData_Click(sender As System.Object, e As System.EventArgs) Handles lblMoreData.Click

@@ -18,7 +18,8 @@ Partial Public Class frmSurfaceEngine
         ' This runs whether or not the formatting above failed.
         Call CalculateVolume()
     End Sub
-    Private Sub cboTType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTType.TextChanged
+    ' Mono raises no TextChanged when a drop-down list's selection changes; Windows does.
+    Private Sub cboTType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTType.TextChanged, cboTType.SelectedIndexChanged
         Call CalculateTankHeatLossBTU()
     End Sub
 #End Region

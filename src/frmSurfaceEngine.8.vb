@@ -67,6 +67,18 @@ Partial Public Class frmSurfaceEngine
         cboClass.Items.Add("[All]")
         AddItems(cboClass.Items, "SELECT  CLASS  FROM  CLASS  ORDER BY CLASS")
         cboClass.Text = "[All]"
+        ' Registration is free but stays asked for until SE.System.dll, which WriteRegData
+        ' writes, is beside the program.
+        If IO.File.Exists(LocalPath & "SE.System.dll") Then
+            RegisteredUser = True
+            RegisterToolStripMenuItem.Text = "Registered"
+            RegisterToolStripMenuItem.Enabled = False
+            Me.Text = "Surface Engine"
+            TryUpload()
+            tmrSEUpdate.Enabled = True
+        Else
+            tmrUnregistered.Enabled = True
+        End If
     End Sub
 
     ''' <summary>
@@ -91,9 +103,13 @@ Partial Public Class frmSurfaceEngine
     ''' caller's Visible = True shows it there.
     ''' </summary>
     Private Sub HidePanels()
+        ' PanLeft to PanHei are in the designer's units, for its 6 x 13 font. Where the system
+        ' font is larger, as under Mono, the form scales its controls, and the panels' place with
+        ' them.
+        Dim sx As Single = CurrentAutoScaleDimensions.Width / 6, sy As Single = CurrentAutoScaleDimensions.Height / 13
         For Each pan As Panel In {panArea, panMetals, panSolutionMakeUp, panPeriodic, panElements, panPlating, panConvert, panRisk, panAbout, panRegister, panHeating, panChemicalAnalysis, panMetalFinishing, panSearch}
             pan.Visible = False
-            pan.SetBounds(PanLeft, PanTop, PanWid, PanHei)
+            pan.SetBounds(PanLeft * sx, PanTop * sy, PanWid * sx, PanHei * sy)
         Next
     End Sub
 

@@ -1,16 +1,6 @@
 <TestFixture>
 Public Class DataTests
-    Private form As frmSurfaceEngine
-
-    <SetUp>
-    Public Sub OpenWindow()
-        form = Open()
-    End Sub
-
-    <TearDown>
-    Public Sub CloseWindow()
-        form.Dispose()
-    End Sub
+    Inherits WindowTests
 
     <Test>
     Public Sub MetalPropertiesListsTheMetalsInRowsTallEnoughForTheirFont()

@@ -12,7 +12,7 @@ Public Class StartTests
         Assert.IsEmpty(hoverLabels.Where(Function(l) l.Visible).Select(Function(l) l.Name))
         Raise(form.picPanArea, "OnClick")
         Assert.IsTrue(form.panArea.Visible)
-        Assert.AreEqual(New Drawing.Point(129, 35), form.panArea.Location)
+        Assert.AreEqual(New Drawing.Point(CInt(129 * form.CurrentAutoScaleDimensions.Width / 6), CInt(35 * form.CurrentAutoScaleDimensions.Height / 13)), form.panArea.Location)
         form.Dispose()
     End Sub
 End Class

@@ -19,14 +19,26 @@ Friend Module Window
 
     ''' <summary>
     ''' Loads the window with its connection string pointed at the database that the build puts
-    ''' beside the tests, since the runner's StartupPath is not the program's folder.
+    ''' beside the tests, since the runner's StartupPath is not the program's folder, and its own
+    ''' folder (where SE.System.dll marks the user registered) at `folder`, by default the tests'
+    ''' folder. An unregistered window asks half a second after its start; the user says No.
     ''' </summary>
-    Friend Function Open(Optional form As frmSurfaceEngine = Nothing) As frmSurfaceEngine
+    Friend Function Open(Optional form As frmSurfaceEngine = Nothing, Optional folder As String = Nothing) As frmSurfaceEngine
         form = If(form, New frmSurfaceEngine)
         SetField(form, "dbcs", "Data Source=" & IO.Path.Combine(TestContext.CurrentContext.TestDirectory, "Surface.Engine.dll"))
+        SetField(form, "LocalPath", If(folder, TestContext.CurrentContext.TestDirectory) & IO.Path.DirectorySeparatorChar)
         form.Show()
+        Answer(Sub() Wait(Function() Not form.tmrUnregistered.Enabled), "No")
         Return form
     End Function
+
+    Friend Sub Wait(done As Func(Of Boolean), Optional seconds As Double = 10)
+        Dim limit As Date = Now.AddSeconds(seconds)
+        Do Until done() OrElse Now > limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
 
     ''' <summary>
     ''' Does what raises a message box, answers the box with the button that reads `button` and
@@ -48,3 +60,18 @@ Friend Module Window
         Return caption
     End Function
 End Module
+
+''' <summary>A fixture whose every test has a window of its own, loaded as Open loads it.</summary>
+Public MustInherit Class WindowTests
+    Protected form As frmSurfaceEngine
+
+    <SetUp>
+    Public Sub OpenWindow()
+        form = Open()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseWindow()
+        form.Dispose()
+    End Sub
+End Class
