@@ -79,6 +79,26 @@ Public Class ScreenTests
     End Sub
 
     <Test>
+    Public Sub SearchOpensASolutionAndAnAnalysisMethod()
+        form.SearchToolStripMenuItem.PerformClick()
+        form.txtSearch.Text = "watts"
+        form.btnSearch.PerformClick()
+        Dim row = Function(section As String, text As String) form.dgvSearch.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString() = section AndAlso r.Cells(4).Value.ToString().StartsWith(text))
+        Dim solution = row("Process Chemistry", "Check pH")
+        form.dgvSearch.CurrentCell = solution.Cells(2)
+        Raise(form.dgvSearch, "OnCellClick", New DataGridViewCellEventArgs(2, solution.Index))
+        Assert.IsTrue(form.panSolutionMakeUp.Visible)
+        StringAssert.StartsWith("Nickel sulphate hexahydrate", form.txtMakeUp.Text)
+
+        form.SearchToolStripMenuItem.PerformClick()
+        Dim method = row("Chemical Analysis Methods", "Boric acid")
+        form.dgvSearch.CurrentCell = method.Cells(2)
+        Raise(form.dgvSearch, "OnCellClick", New DataGridViewCellEventArgs(2, method.Index))
+        Assert.IsTrue(form.panChemicalAnalysis.Visible)
+        StringAssert.Contains("Boric acid (g/l) = titre (ml) x 1.237", form.txtMethodInstruction.Text)
+    End Sub
+
+    <Test>
     Public Sub SearchSaysWhenNothingMatchesAndNeedsASection()
         form.SearchToolStripMenuItem.PerformClick()
         form.txtSearch.Text = "zzzz"
