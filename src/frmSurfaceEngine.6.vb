@@ -63,7 +63,7 @@ Partial Public Class frmSurfaceEngine
         lblClickColumns.Visible = False
     End Sub
     Private Sub dgvElements_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvElements.CellClick
-        GetCompounds()
+        GetCompounds(dgvElements.CurrentRow.Cells(0).Value)
     End Sub
     Private Sub dgvElements_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvElements.Click
         lblEleClickCol.Visible = False

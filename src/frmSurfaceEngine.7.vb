@@ -180,23 +180,7 @@ Partial Public Class frmSurfaceEngine
             cell.Selected = False
         Next
 
-        Dim sql As String = "SELECT  ID,  COMPOUND,  FORMULA,  MOLAR_MASS    FROM  CHEMICAL_COMPOUNDS  ORDER BY COMPOUND"
-        Dim COM_DataAdapter As New OleDbDataAdapter
-        Dim COM_DataTable As New DataTable
-        Dim COM_Connection As New OleDbConnection
-        COM_Connection.ConnectionString = dbcs
-        COM_Connection.Open()
-        COM_DataAdapter = New OleDbDataAdapter(sql, COM_Connection)
-        COM_DataAdapter.Fill(COM_DataTable)
-        dgvCompounds.DataSource = COM_DataTable
-        COM_Connection.Close()
-        COM_Connection.Dispose()
-        dgvCompounds.Columns(0).Visible = False
-        dgvCompounds.Columns(1).Width = 310
-        dgvCompounds.Columns(2).Width = 200
-        dgvCompounds.Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        dgvCompounds.Columns(3).Width = 170
-        dgvCompounds.Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+        Call GetCompounds()
     End Sub
     Private Sub GetCategories()
         'All category list are getting displayed in cboCategory list...

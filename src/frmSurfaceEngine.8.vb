@@ -144,17 +144,23 @@ Partial Public Class frmSurfaceEngine
     End Sub
 
     ''' <summary>
-    ''' Lists the compounds of the element in the current dgvElements row, whose column 0 is the
-    ''' element's ID.
+    ''' Lists the compounds of the element whose ID is given, or every compound when none is.
     ''' </summary>
-    Private Sub GetCompounds()
-        Dim sql As String = "SELECT  ID,  COMPOUND,  FORMULA,  MOLAR_MASS    FROM  CHEMICAL_COMPOUNDS  WHERE ELEMENT_ID=?  ORDER BY COMPOUND"
+    Private Sub GetCompounds(Optional ByVal elementId As Object = Nothing)
+        Dim WhereClause As String = ""
+        If elementId IsNot Nothing Then
+            WhereClause = " WHERE ELEMENT_ID=? "
+        End If
+        Dim sql As String = "SELECT  ID,  COMPOUND,  FORMULA,  MOLAR_MASS    FROM  CHEMICAL_COMPOUNDS " & WhereClause & " ORDER BY COMPOUND"
+        Dim COM_DataAdapter As New OleDbDataAdapter
         Dim COM_DataTable As New DataTable
         Dim COM_Connection As New OleDbConnection
         COM_Connection.ConnectionString = dbcs
         COM_Connection.Open()
-        Dim COM_DataAdapter As New OleDbDataAdapter(sql, COM_Connection)
-        COM_DataAdapter.SelectCommand.Parameters.AddWithValue("@ELEMENT_ID", dgvElements.CurrentRow.Cells(0).Value)
+        COM_DataAdapter = New OleDbDataAdapter(sql, COM_Connection)
+        If WhereClause <> "" Then
+            COM_DataAdapter.SelectCommand.Parameters.AddWithValue("@ELEMENT_ID", elementId)
+        End If
         COM_DataAdapter.Fill(COM_DataTable)
         dgvCompounds.DataSource = COM_DataTable
         COM_Connection.Close()
