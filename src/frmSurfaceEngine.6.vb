@@ -200,6 +200,9 @@ Partial Public Class frmSurfaceEngine
         wrt.WriteLine(ClientData)
         wrt.Close()
         wrt.Dispose()
+        SetRegistered()
+    End Sub
+    Private Sub SetRegistered()
         RegisteredUser = True
         RegisterToolStripMenuItem.Text = "Registered"
         RegisterToolStripMenuItem.Enabled = False

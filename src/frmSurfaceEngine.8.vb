@@ -70,10 +70,7 @@ Partial Public Class frmSurfaceEngine
         ' Registration is free but stays asked for until SE.System.dll, which WriteRegData
         ' writes, is beside the program.
         If IO.File.Exists(LocalPath & "SE.System.dll") Then
-            RegisteredUser = True
-            RegisterToolStripMenuItem.Text = "Registered"
-            RegisterToolStripMenuItem.Enabled = False
-            Me.Text = "Surface Engine"
+            SetRegistered()
             TryUpload()
             tmrSEUpdate.Enabled = True
         Else
