@@ -33,8 +33,7 @@ Public Class ScreenTests
         Assert.AreEqual({"Acid Copper Sulphate", "Copper Cyanide (Rochelle)"}, form.cboAnaSolution.Items)
         form.cboAnaSolution.SelectedItem = "Acid Copper Sulphate"
         Assert.AreEqual(2, form.dgvMethods.Rows.Count)
-        form.dgvMethods.CurrentCell = form.dgvMethods.Rows(1).Cells(3)
-        Raise(form.dgvMethods, "OnCellClick", New DataGridViewCellEventArgs(3, 1))
+        ClickCell(form.dgvMethods.Rows(1).Cells(3))
         StringAssert.Contains("Sulphuric acid (g/l) = titre (ml) x 9.808", form.txtMethodInstruction.Text)
 
         Dim pdfs As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
@@ -55,8 +54,7 @@ Public Class ScreenTests
         Assert.AreEqual({"Copper Plating", "Nickel Plating"}, form.cboProcess.Items)
         form.cboProcess.SelectedItem = "Nickel Plating"
         Assert.AreEqual({"Bright nickel", "Pitting"}, form.dgvSubject.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
-        form.dgvSubject.CurrentCell = form.dgvSubject.Rows(1).Cells(1)
-        Raise(form.dgvSubject, "OnCellClick", New DataGridViewCellEventArgs(1, 1))
+        ClickCell(form.dgvSubject.Rows(1).Cells(1))
         StringAssert.StartsWith("Pits in nickel", form.txtSubjectData.Text)
     End Sub
 
@@ -71,8 +69,7 @@ Public Class ScreenTests
         StringAssert.EndsWith("found " & form.dgvSearch.Rows.Count & " results!", form.lblSearchResult.Text)
 
         Dim pitting = form.dgvSearch.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(4).Value.ToString() = "Pitting")
-        form.dgvSearch.CurrentCell = pitting.Cells(2)
-        Raise(form.dgvSearch, "OnCellClick", New DataGridViewCellEventArgs(2, pitting.Index))
+        ClickCell(pitting.Cells(2))
         Assert.IsTrue(form.panMetalFinishing.Visible)
         Assert.IsFalse(form.panSearch.Visible)
         StringAssert.StartsWith("Pits in nickel", form.txtSubjectData.Text)
@@ -85,15 +82,13 @@ Public Class ScreenTests
         form.btnSearch.PerformClick()
         Dim row = Function(section As String, text As String) form.dgvSearch.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString() = section AndAlso r.Cells(4).Value.ToString().StartsWith(text))
         Dim solution = row("Process Chemistry", "Check pH")
-        form.dgvSearch.CurrentCell = solution.Cells(2)
-        Raise(form.dgvSearch, "OnCellClick", New DataGridViewCellEventArgs(2, solution.Index))
+        ClickCell(solution.Cells(2))
         Assert.IsTrue(form.panSolutionMakeUp.Visible)
         StringAssert.StartsWith("Nickel sulphate hexahydrate", form.txtMakeUp.Text)
 
         form.SearchToolStripMenuItem.PerformClick()
         Dim method = row("Chemical Analysis Methods", "Boric acid")
-        form.dgvSearch.CurrentCell = method.Cells(2)
-        Raise(form.dgvSearch, "OnCellClick", New DataGridViewCellEventArgs(2, method.Index))
+        ClickCell(method.Cells(2))
         Assert.IsTrue(form.panChemicalAnalysis.Visible)
         StringAssert.Contains("Boric acid (g/l) = titre (ml) x 1.237", form.txtMethodInstruction.Text)
     End Sub

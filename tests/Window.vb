@@ -9,6 +9,12 @@ Friend Module Window
         target.GetType().GetMethod(onEvent, Members).Invoke(target, {If(e, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>Clicks a grid's cell: it becomes the current cell, then CellClick is raised.</summary>
+    Friend Sub ClickCell(cell As DataGridViewCell)
+        cell.DataGridView.CurrentCell = cell
+        Raise(cell.DataGridView, "OnCellClick", New DataGridViewCellEventArgs(cell.ColumnIndex, cell.RowIndex))
+    End Sub
+
     Friend Function Field(form As frmSurfaceEngine, name As String) As Object
         Return GetType(frmSurfaceEngine).GetField(name, Members).GetValue(form)
     End Function
