@@ -876,7 +876,7 @@ Partial Class frmSurfaceEngine
         '
         Me.lblElementData2.BackColor = System.Drawing.Color.Transparent
         Me.lblElementData2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblElementData2.ForeColor = System.Drawing.Color.Transparent
+        Me.lblElementData2.ForeColor = System.Drawing.Color.White
         Me.lblElementData2.Location = New System.Drawing.Point(361, 46)
         Me.lblElementData2.Name = "lblElementData2"
         Me.lblElementData2.Size = New System.Drawing.Size(277, 133)
@@ -886,7 +886,7 @@ Partial Class frmSurfaceEngine
         '
         Me.lblElementData1.BackColor = System.Drawing.Color.Transparent
         Me.lblElementData1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblElementData1.ForeColor = System.Drawing.Color.Transparent
+        Me.lblElementData1.ForeColor = System.Drawing.Color.White
         Me.lblElementData1.Location = New System.Drawing.Point(114, 42)
         Me.lblElementData1.Name = "lblElementData1"
         Me.lblElementData1.Size = New System.Drawing.Size(241, 137)
@@ -896,7 +896,7 @@ Partial Class frmSurfaceEngine
         '
         Me.lblElement.BackColor = System.Drawing.Color.Transparent
         Me.lblElement.Font = New System.Drawing.Font("Microsoft Sans Serif", 26.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblElement.ForeColor = System.Drawing.Color.Transparent
+        Me.lblElement.ForeColor = System.Drawing.Color.White
         Me.lblElement.Location = New System.Drawing.Point(68, 0)
         Me.lblElement.Name = "lblElement"
         Me.lblElement.Size = New System.Drawing.Size(415, 42)

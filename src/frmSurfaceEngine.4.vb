@@ -106,7 +106,11 @@ Partial Public Class frmSurfaceEngine
     Private Sub PrintData()
         Dim doc As New System.Drawing.Printing.PrintDocument
         AddHandler doc.PrintPage, Sub(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
-                                      e.Graphics.DrawString(PrintString, New Font("Microsoft Sans Serif", 10), Brushes.Black, e.MarginBounds)
+                                      ' Drawn in points, MarginBounds scaled from hundredths of an inch: Mono's default
+                                      ' page unit measures and draws the text in different units and clips each line.
+                                      e.Graphics.PageUnit = GraphicsUnit.Point
+                                      Dim m As Rectangle = e.MarginBounds
+                                      e.Graphics.DrawString(PrintString, New Font("Microsoft Sans Serif", 10), Brushes.Black, New RectangleF(m.X * 0.72F, m.Y * 0.72F, m.Width * 0.72F, m.Height * 0.72F))
                                   End Sub
         doc.Print()
         doc.Dispose()

@@ -45,6 +45,7 @@ Public Class ScreenTests
         Threading.Thread.Sleep(1000)
         Dim text = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.RedirectStandardOutput = True, .UseShellExecute = False}).StandardOutput.ReadToEnd()
         StringAssert.Contains("titre (ml) x 9.808", text)
+        StringAssert.Contains("from red to yellow.", text)
     End Sub
 
     <Test>
