@@ -243,7 +243,7 @@ Partial Public Class frmSurfaceEngine
 
             Try
                 Dim ts As TimeSpan = TimeSpan.FromMinutes((Val(txtAh.Text) * 60) / Val(txtReqA.Text))
-                txtPlateTime.Text = $"{ts.Hours}:{ts.Minutes:00}:{ts.Seconds:00}"
+                txtPlateTime.Text = $"{Int(ts.TotalHours)}:{ts.Minutes:00}:{ts.Seconds:00}"
             Catch ex As Exception
                 txtPlateTime.Text = "0:00:00"
             End Try
@@ -499,7 +499,7 @@ Partial Public Class frmSurfaceEngine
                 sebDate = DateTime.ParseExact(sbDate, "dd/MM/yyyy", System.Globalization.DateTimeFormatInfo.InvariantInfo)
 
                 wb = Replace(ss, "Update", "")
-                Trim(wb)
+                wb = Trim(wb)
 
                 If BuildDate < sebDate Then
                     If MsgBox("There is an update available online." & vbNewLine & wb & vbNewLine & "Do you want to run the update now?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Update") = vbYes Then
@@ -509,6 +509,7 @@ Partial Public Class frmSurfaceEngine
                             System.Diagnostics.Process.Start(LocalPath & "updates\se.exe")
                             End
                         Catch ex As Exception
+                            MsgBox("The update could not be downloaded or run.", MsgBoxStyle.Exclamation, "Update")
                         End Try
                     End If
                 End If

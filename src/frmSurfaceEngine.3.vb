@@ -586,6 +586,7 @@ Partial Public Class frmSurfaceEngine
     End Sub
 
     Private Sub GetSubjectData()
+        Dim dbConn As New OleDbConnection
         Try
             Dim sSQL As String = "SELECT PARAGRAPH " & _
                   "   FROM  PROCESSES  " & _
@@ -593,7 +594,6 @@ Partial Public Class frmSurfaceEngine
 
             Dim dbAdapter As New OleDbDataAdapter
             Dim dbTable As New DataTable
-            Dim dbConn As New OleDbConnection
 
             dbConn.ConnectionString = dbcs
             dbConn.Open()
@@ -611,6 +611,8 @@ Partial Public Class frmSurfaceEngine
 
         Catch ex As Exception
 
+        Finally
+            dbConn.Dispose()
         End Try
 
     End Sub

@@ -348,7 +348,7 @@ Partial Public Class frmSurfaceEngine
 
     Private Sub PlatingSolutionSelected()
         Dim sqls As String
-        sqls = "SELECT  MIN_CD,  MAX_CD,  EFFICIENCY,  E.VALENCY,  P.DEPOSITION  FROM  PLATING_SOLUTION P, ELECTROPLATE E  WHERE E.ID=P.EP_ID AND P.TYPE=?"
+        sqls = "SELECT  MIN_CD,  MAX_CD,  EFFICIENCY,  E.VALENCY,  P.DEPOSITION  FROM  PLATING_SOLUTION P, ELECTROPLATE E  WHERE E.ID=P.EP_ID AND P.TYPE=? AND E.METAL_ID=?"
         Dim DA_Main As New System.Data.OleDb.OleDbDataAdapter
         Dim DT_Main As New DataTable
         Dim CN_Main As New System.Data.OleDb.OleDbConnection
@@ -356,8 +356,9 @@ Partial Public Class frmSurfaceEngine
         CN_Main.Open()
         DA_Main = New System.Data.OleDb.OleDbDataAdapter(sqls, CN_Main)
         DA_Main.SelectCommand.Parameters.AddWithValue("@TYPE", cboSolutionType.Text)
+        DA_Main.SelectCommand.Parameters.AddWithValue("@METAL_ID", PlateMetalID)
         DA_Main.Fill(DT_Main)
-        ' Only the first row for the chosen TYPE is used.
+        ' Only the first row for the chosen TYPE of the chosen metal is used.
         If DT_Main.Rows.Count > 0 Then
             lblSelectMetal.Text = ""
             txtCDMindm.Text = Format(DT_Main.Rows(0)(0), "0.0#")
@@ -368,14 +369,15 @@ Partial Public Class frmSurfaceEngine
             ' The trackbar works in tenths of A/dm², so a range of 1.0 to 5.0 A/dm² becomes 10 to
             ' 50. Minimum is set before Maximum. If the new minimum is above the old maximum,
             ' TrackBar raises Maximum to match, and the next line then sets the real maximum.
-            tbrCD.Minimum = Val(txtCDMindm.Text) * 10
-            tbrCD.Maximum = Val(txtCDMaxdm.Text) * 10
+            ' The texts were just formatted in the current culture, so CDbl reads them back.
+            tbrCD.Minimum = CDbl(txtCDMindm.Text) * 10
+            tbrCD.Maximum = CDbl(txtCDMaxdm.Text) * 10
             ' Value is set only after both bounds, because TrackBar rejects a Value outside
             ' Minimum..Maximum. The midpoint of 10 and 50 is 30, which is 3.0 A/dm².
             tbrCD.Value = tbrCD.Maximum * 0.5 + tbrCD.Minimum * 0.5
             ' This shows the same midpoint as the trackbar, turned back into A/dm² (30 * 0.1 =
             ' 3.0).
-            txtAdm.Text = Format((tbrCD.Maximum * 0.5 + tbrCD.Minimum * 0.5) * 0.1, "0.0#")
+            txtAdm.Text = Format(tbrCD.Value * 0.1, "0.0#")
             Electroplate()
         End If
         CN_Main.Close()

@@ -80,12 +80,13 @@ Partial Public Class frmSurfaceEngine
                         Exit Sub
                     Else
                         ' Open cone: the inner cone has diameter w − 2h and height l − h. Its side
-                        ' is added and its base disc is taken off the outer base.
-                        s = ((3.1416 * w * l) / 2) + (0.7854 * (w * w)) + ((3.1416 * (w - (h * 2)) * (l - (h))) / 2) - (0.7854 * ((w - (h * 2)) * (w - (h * 2))))
+                        ' is added and its base disc is taken off the outer base. Each side is π × d
+                        ' × the slant height √(height² + (d/2)²), halved.
+                        s = ((3.1416 * w * Math.Sqrt(l * l + w * w / 4)) / 2) + (0.7854 * (w * w)) + ((3.1416 * (w - (h * 2)) * Math.Sqrt((l - h) * (l - h) + (w - (h * 2)) * (w - (h * 2)) / 4)) / 2) - (0.7854 * ((w - (h * 2)) * (w - (h * 2))))
                         v = ((0.7854 * (w * w) * l) / 3) - (0.7854 * ((w - (h * 2)) * (w - (h * 2))) * (l - (h)) / 3)
                     End If
                 Else
-                    s = ((3.1416 * w * l) / 2) + (0.7854 * (w * w))
+                    s = ((3.1416 * w * Math.Sqrt(l * l + w * w / 4)) / 2) + (0.7854 * (w * w))
                     ' The volume is one third of a cylinder with the same diameter and height.
                     v = 0.7854 * (w * w) * l / 3
                 End If
@@ -646,7 +647,7 @@ Partial Public Class frmSurfaceEngine
             ' infinity or NaN rather than an exception. FromMinutes then throws, and the catch
             ' shows zero time.
             Dim span As System.TimeSpan = System.TimeSpan.FromMinutes((Val(txtAh.Text) * 60) / Val(txtReqA.Text))
-            txtPlateTime.Text = String.Format("{0}:{1:00}:{2:00}", span.Hours, span.Minutes, span.Seconds)
+            txtPlateTime.Text = String.Format("{0}:{1:00}:{2:00}", Int(span.TotalHours), span.Minutes, span.Seconds)
         Catch ex As Exception
             txtPlateTime.Text = "0:00:00"
         End Try

@@ -171,16 +171,17 @@ Partial Public Class frmSurfaceEngine
             sUpDate = Microsoft.VisualBasic.Right(sR1, 10)
             dVer = Date.ParseExact(sUpDate, "dd/MM/yyyy", Globalization.DateTimeFormatInfo.InvariantInfo)
             sR1 = Replace(sR1, "Update", "")
-            Trim(sR1)
+            sR1 = Trim(sR1)
             If BuildDate < dVer Then
                 If MsgBox("There is an update available online." & vbNewLine & _
                           sR1 & vbNewLine & _
                           "Do you want to run the update now?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Update") = MsgBoxResult.Yes Then
                     Try
-                        My.Computer.Network.DownloadFile("http://www.vendor.example/updates/se.exe", LocalPath & "Updates\se.exe", "", "", True, 4000, True)
+                        My.Computer.Network.DownloadFile("https://www.vendor.example/updates/se.exe", LocalPath & "Updates\se.exe", "", "", True, 4000, True)
                         Process.Start(LocalPath & "updates\se.exe")
                         End
                     Catch ex As Exception
+                        MsgBox("The update could not be downloaded or run.", MsgBoxStyle.Exclamation, "Update")
                     End Try
                 End If
             End If

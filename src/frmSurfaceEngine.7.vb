@@ -282,14 +282,14 @@ Partial Public Class frmSurfaceEngine
     ''' then keeps whatever text it already had.
     ''' </summary>
     Private Sub GetSubjectData()
+        Dim dATA_Connection As OleDbConnection
+        dATA_Connection = New OleDbConnection
         Try
             Dim DATA_DataAdapter As OleDbDataAdapter
             Dim DATA_DataTable As DataTable
-            Dim dATA_Connection As OleDbConnection
             Dim sql As String = "SELECT PARAGRAPH    FROM  PROCESSES  WHERE ID= ? ORDER BY ID "
             DATA_DataAdapter = New OleDbDataAdapter
             DATA_DataTable = New DataTable
-            dATA_Connection = New OleDbConnection
             dATA_Connection.ConnectionString = dbcs
             dATA_Connection.Open()
             DATA_DataAdapter = New OleDbDataAdapter(sql, dATA_Connection)
@@ -302,6 +302,8 @@ Partial Public Class frmSurfaceEngine
             dATA_Connection.Dispose()
         Catch ex As Exception
 
+        Finally
+            dATA_Connection.Dispose()
         End Try
     End Sub
     Private Sub cboProcess_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboProcess.SelectedValueChanged

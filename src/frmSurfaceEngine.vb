@@ -328,7 +328,7 @@ Partial Public Class frmSurfaceEngine
         ' Bring up data on the selected plating solution
         Dim strSQLString As String
 
-        ' Rows are matched by TYPE alone, and only the first row is used.
+        ' Rows are matched by TYPE and the chosen metal, and only the first row is used.
         strSQLString = "SELECT  " & _
             "MIN_CD,  " & _
             "MAX_CD,  " & _
@@ -337,7 +337,7 @@ Partial Public Class frmSurfaceEngine
             "P.DEPOSITION  " & _
             "FROM  PLATING_SOLUTION P, " & _
             "ELECTROPLATE E  " & _
-            "WHERE E.ID=P.EP_ID AND P.TYPE=?"
+            "WHERE E.ID=P.EP_ID AND P.TYPE=? AND E.METAL_ID=?"
 
         Dim da As New OleDbDataAdapter
         Dim dt As New DataTable
@@ -346,6 +346,7 @@ Partial Public Class frmSurfaceEngine
         cn.Open()
         Dim DA1 As New OleDbDataAdapter(strSQLString, cn)
         DA1.SelectCommand.Parameters.AddWithValue("?", cboSolutionType.Text)
+        DA1.SelectCommand.Parameters.AddWithValue("?", PlateMetalID)
         DA1.Fill(dt)
         If dt.Rows.Count > 0 Then
             lblSelectMetal.Text = ""
@@ -355,14 +356,14 @@ Partial Public Class frmSurfaceEngine
             txtValency.Text = Format(dt.Rows(0).Item(3), "0")
             ' Both limits are set before Value, so the new Value falls inside the range; a
             ' TrackBar rejects a Value outside Minimum..Maximum. Limits round to whole tenths, so
-            ' 2.25 becomes 22.
-            tbrCD.Minimum = CInt(Val(txtCDMindm.Text) * 10)
-            tbrCD.Maximum = CInt(Val(txtCDMaxdm.Text) * 10)
+            ' 2.25 becomes 22. The texts are in the current culture, so CDbl reads them back.
+            tbrCD.Minimum = CInt(CDbl(txtCDMindm.Text) * 10)
+            tbrCD.Maximum = CInt(CDbl(txtCDMaxdm.Text) * 10)
             ' The bar works in tenths of A/dm², and CInt rounds halves to even. Limits 1.0 and 2.5
-            ' become 10 and 25, so the midpoint 17.5 puts the bar on 18 (1.8), while txtAdm shows
-            ' 1.75.
+            ' become 10 and 25, so the midpoint 17.5 puts the bar on 18 (1.8), and txtAdm shows
+            ' 1.8 too.
             tbrCD.Value = CInt(tbrCD.Maximum * 0.5 + tbrCD.Minimum * 0.5)
-            txtAdm.Text = Format((tbrCD.Maximum * 0.5 + tbrCD.Minimum * 0.5) * 0.1, "0.0#") ' Average, ADM
+            txtAdm.Text = Format(tbrCD.Value * 0.1, "0.0#") ' Average, ADM
             Electroplate()
         End If
         cn.Close()
@@ -455,13 +456,13 @@ Partial Public Class frmSurfaceEngine
                     Else
                         ' The inner cone has diameter Y - 2Z and height X - Z. The top term is the
                         ' outer disc less the bore disc.
-                        sqmm = CSng((3.1416 * Y * X / 2) + (0.7854 * (Y * Y)) + (3.1416 * (Y - Z * 2) * (X - Z) / 2) - (0.7854 * ((Y - Z * 2) * (Y - Z * 2))))    ' Area of the inner and outer circumferences and the top 
+                        sqmm = CSng((3.1416 * Y * Math.Sqrt(X * X + Y * Y / 4) / 2) + (0.7854 * (Y * Y)) + (3.1416 * (Y - Z * 2) * Math.Sqrt((X - Z) * (X - Z) + (Y - Z * 2) * (Y - Z * 2) / 4) / 2) - (0.7854 * ((Y - Z * 2) * (Y - Z * 2))))    ' Area of the inner and outer circumferences and the top 
                         ' Volume is the outer cone less the inner cone. For height 40, diameter 30
                         ' and wall 5 this is 9424.8 - 3665.2 ≈ 5759.6 mm³.
                         cumm = CSng((0.7854 * (Y * Y) * X / 3) - (0.7854 * ((Y - Z * 2) * (Y - Z * 2)) * (X - Z) / 3))  ' Top surface area of cone is negligible
                     End If
                 Else
-                    sqmm = CSng((3.1416 * Y * X / 2) + (0.7854 * (Y * Y)))    ' Area of top & bottom & outer circumference
+                    sqmm = CSng((3.1416 * Y * Math.Sqrt(X * X + Y * Y / 4) / 2) + (0.7854 * (Y * Y)))    ' Area of top & bottom & outer circumference
                     cumm = CSng(0.7854 * (Y * Y) * X / 3)    ' Volume is Area x 1/3 height
                 End If
         End Select

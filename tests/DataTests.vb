@@ -31,6 +31,15 @@ Public Class DataTests
         Dim tube As String = form.txtSqMm.Text
         Assert.AreEqual("Wall too thick!", Answer(Sub() form.txtZ.Text = "6"))
         Assert.AreEqual(tube, form.txtSqMm.Text)
+
+        ' A cone's side is half of π × diameter × the slant height, not the vertical height.
+        Raise(form.picCone0, "OnClick")
+        form.txtZ.Text = "2"
+        form.txtX.Text = "10"
+        form.txtY.Text = "20"
+        Assert.AreEqual("758.4493", form.txtSqMm.Text)
+        Raise(form.chkBothSides, "OnClick")
+        Assert.AreEqual("841.7321", form.txtSqMm.Text)
     End Sub
 
     <Test>
@@ -60,6 +69,24 @@ Public Class DataTests
         Assert.AreEqual("0.896", form.txtDepositWt.Text)
         Assert.AreEqual("0.755", form.txtAh.Text)
         Assert.AreEqual("0:22:39", form.txtPlateTime.Text)
+
+        ' A decimal comma in the limits, and a type name that another metal's solution shares.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            form.cboMetal.SelectedItem = "Silver"
+            form.cboSolutionType.SelectedItem = "Silver Cyanide"
+            Assert.AreEqual({5, 15}, {form.tbrCD.Minimum, form.tbrCD.Maximum})
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Dim data As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(data, IO.File.ReadAllText(IO.Path.Combine(TestContext.CurrentContext.TestDirectory, "Surface.Engine.dll")) & "UPDATE PLATING_SOLUTION SET TYPE = 'Acid Sulphate' WHERE ID IN (1, 8);")
+        SetField(form, "dbcs", "Data Source=" & data)
+        form.cboMetal.SelectedItem = "Tin"
+        form.cboSolutionType.SelectedItem = "Acid Sulphate"
+        Assert.AreEqual({"3.0", "95.0"}, {form.txtCDMaxdm.Text, form.txtCCE.Text})
+        IO.File.Delete(data)
     End Sub
 
     <Test>
