@@ -548,8 +548,8 @@ Partial Public Class frmSurfaceEngine
 
 
     Private Sub GetConvertionData()
-        f1 = 0
-        f2 = 0
+        ConvertFactor = 0
+        ConvertOffset = 0
 
         Dim s As String = "SELECT  FORMULA, FORM2  FROM  CONVERSION WHERE CONVERT=?"
 
@@ -565,8 +565,8 @@ Partial Public Class frmSurfaceEngine
         Dim ad As New OleDbDataAdapter(s, DbC)
         ad.SelectCommand.Parameters.AddWithValue("@CONVERT", lstConvert.Text)
         ad.Fill(dt)
-        f1 = dt.Rows(0).Item(0)
-        f2 = dt.Rows(0).Item(1)
+        ConvertFactor = dt.Rows(0).Item(0)
+        ConvertOffset = dt.Rows(0).Item(1)
 
         DbC.Close()
         DbC.Dispose()
@@ -581,15 +581,15 @@ Partial Public Class frmSurfaceEngine
 
 
     Private Sub Calculate()
-        If f1 = 0 Then
+        If ConvertFactor = 0 Then
             txtResult.Text = "0.0"
             Exit Sub
         End If
 
-        If f2 <= 0 Then
-            txtResult.Text = Format((Val(txtConvert.Text) + f2) * f1, "0.0####")
+        If ConvertOffset <= 0 Then
+            txtResult.Text = Format((Val(txtConvert.Text) + ConvertOffset) * ConvertFactor, "0.0####")
         Else
-            txtResult.Text = Format(Val(txtConvert.Text) * f1 + f2, "0.0####")
+            txtResult.Text = Format(Val(txtConvert.Text) * ConvertFactor + ConvertOffset, "0.0####")
         End If
 
     End Sub

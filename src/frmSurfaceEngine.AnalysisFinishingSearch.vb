@@ -80,7 +80,7 @@ Partial Public Class frmSurfaceEngine
         End If
         Dim sql As String = "SELECT  DISTINCT(SOLUTION)  FROM  CHEMICAL_ANALYSIS " & WhereClause & " ORDER BY SOLUTION"
         Dim SC_DataAdapter As New OleDbDataAdapter
-        Dim sc_DataTable As New DataTable
+        Dim SC_DataTable As New DataTable
         Dim SC_Connection As New OleDbConnection
         SC_Connection.ConnectionString = dbcs
         SC_Connection.Open()
@@ -90,10 +90,10 @@ Partial Public Class frmSurfaceEngine
         If WhereClause <> "" Then
             SC_DataAdapter.SelectCommand.Parameters.AddWithValue("@PROCESS", cboAnaProcess.Text)
         End If
-        SC_DataAdapter.Fill(sc_DataTable)
-        If sc_DataTable.Rows.Count > 0 Then
-            For i As Integer = 0 To (sc_DataTable.Rows.Count - 1)
-                cboAnaSolution.Items.Add(sc_DataTable.Rows(i).Item(0) + "")
+        SC_DataAdapter.Fill(SC_DataTable)
+        If SC_DataTable.Rows.Count > 0 Then
+            For i As Integer = 0 To (SC_DataTable.Rows.Count - 1)
+                cboAnaSolution.Items.Add(SC_DataTable.Rows(i).Item(0) + "")
             Next
         End If
         SC_Connection.Close()
@@ -282,28 +282,27 @@ Partial Public Class frmSurfaceEngine
     ''' then keeps whatever text it already had.
     ''' </summary>
     Private Sub GetSubjectData()
-        Dim dATA_Connection As OleDbConnection
-        dATA_Connection = New OleDbConnection
+        Dim DATA_Connection As OleDbConnection
+        DATA_Connection = New OleDbConnection
         Try
             Dim DATA_DataAdapter As OleDbDataAdapter
             Dim DATA_DataTable As DataTable
             Dim sql As String = "SELECT PARAGRAPH    FROM  PROCESSES  WHERE ID= ? ORDER BY ID "
-            DATA_DataAdapter = New OleDbDataAdapter
             DATA_DataTable = New DataTable
-            dATA_Connection.ConnectionString = dbcs
-            dATA_Connection.Open()
-            DATA_DataAdapter = New OleDbDataAdapter(sql, dATA_Connection)
+            DATA_Connection.ConnectionString = dbcs
+            DATA_Connection.Open()
+            DATA_DataAdapter = New OleDbDataAdapter(sql, DATA_Connection)
             ' The ID comes from hidden column 0 of dgvSubject, which GetSubjects fills with ID.
             DATA_DataAdapter.SelectCommand.Parameters.AddWithValue("@ID", dgvSubject.CurrentRow.Cells(0).Value)
             DATA_DataAdapter.Fill(DATA_DataTable)
             ' Only the first row is used, since ID selects a single subject.
             txtSubjectData.Text = DATA_DataTable.Rows(0).Item(0) + ""
-            dATA_Connection.Close()
-            dATA_Connection.Dispose()
+            DATA_Connection.Close()
+            DATA_Connection.Dispose()
         Catch ex As Exception
 
         Finally
-            dATA_Connection.Dispose()
+            DATA_Connection.Dispose()
         End Try
     End Sub
     Private Sub cboProcess_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboProcess.SelectedValueChanged
@@ -467,9 +466,9 @@ Partial Public Class frmSurfaceEngine
         Call SearchCheck()
     End Sub
     Private Sub txtSearch_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
-        ' Enter (character 13) runs the search directly. Unlike btnSearch_Click, this path does
-        ' not show lblMoreData.
-        If e.KeyChar = Chr(13) Then
+        ' Enter runs the search directly. Unlike btnSearch_Click, this path does not show
+        ' lblMoreData.
+        If e.KeyChar = ControlChars.Cr Then
             Call SearchData()
         End If
     End Sub

@@ -514,7 +514,7 @@ Partial Public Class frmSurfaceEngine
                             & " ELEMENTS " _
                             & " WHERE X=? AND Y=?"
         Dim da As New OleDb.OleDbDataAdapter
-        Dim Dept As New DataTable
+        Dim dt As New DataTable
         Dim cnn As New OleDbConnection
         cnn.ConnectionString = dbcs
         cnn.Open()
@@ -523,26 +523,26 @@ Partial Public Class frmSurfaceEngine
         ' names are ignored.
         da.SelectCommand.Parameters.AddWithValue("@X", Val(txtX1.Text))
         da.SelectCommand.Parameters.AddWithValue("@Y", Val(txtY1.Text))
-        da.Fill(Dept)
+        da.Fill(dt)
         ' Only the first matching row is shown. No match clears the labels and restores the
         ' default cursor.
-        If Dept.Rows.Count > 0 Then
+        If dt.Rows.Count > 0 Then
             lblHoverOver.Visible = False
-            lblElement.Text = UCase(Dept.Rows(0).Item(1) + "")
+            lblElement.Text = UCase(dt.Rows(0).Item(1) + "")
             Dim data As String = ""
-            data = "Atomic No.: " & Dept.Rows(0).Item(2) & vbNewLine
-            data = data & "Symbol: " & Dept.Rows(0).Item(3) & vbNewLine
-            data = data & "Group No.: " & Dept.Rows(0).Item(4) & vbNewLine
-            data = data & "Period No.: " & Dept.Rows(0).Item(5) & vbNewLine
-            data = data & "Atomic Mass: " & Dept.Rows(0).Item(6) & vbNewLine
-            data = data & "Density: " & Dept.Rows(0).Item(10) & " g/ml"
+            data = "Atomic No.: " & dt.Rows(0).Item(2) & vbNewLine
+            data = data & "Symbol: " & dt.Rows(0).Item(3) & vbNewLine
+            data = data & "Group No.: " & dt.Rows(0).Item(4) & vbNewLine
+            data = data & "Period No.: " & dt.Rows(0).Item(5) & vbNewLine
+            data = data & "Atomic Mass: " & dt.Rows(0).Item(6) & vbNewLine
+            data = data & "Density: " & dt.Rows(0).Item(10) & " g/ml"
             lblElementData1.Text = data
 
             data = ""
-            data = data & "Melting Point: " & Dept.Rows(0).Item(7) & " °C" & vbNewLine
-            data = data & "Boiling Point: " & Dept.Rows(0).Item(8) & " °C" & vbNewLine
-            data = data & "Crystal: " & Dept.Rows(0).Item(11) & vbNewLine & vbNewLine
-            data = data & "CAS No.: " & Dept.Rows(0).Item(12) & vbNewLine
+            data = data & "Melting Point: " & dt.Rows(0).Item(7) & " °C" & vbNewLine
+            data = data & "Boiling Point: " & dt.Rows(0).Item(8) & " °C" & vbNewLine
+            data = data & "Crystal: " & dt.Rows(0).Item(11) & vbNewLine & vbNewLine
+            data = data & "CAS No.: " & dt.Rows(0).Item(12) & vbNewLine
             lblElementData2.Text = data
 
             panPeriodic.Cursor = Cursors.Hand

@@ -103,7 +103,7 @@ Partial Public Class frmSurfaceEngine
         End If
     End Sub
     Private Sub UploadRegData()
-        Dim sStr As String = Environment.MachineName.ToString
+        Dim sStr As String = Environment.MachineName
         Dim sBck As String = sStr & Format(Now, "yyMMddHHmm") & ".txt"
         Try
             FileCopy(LocalPath & "SE.System.dll", LocalPath & sBck)
@@ -148,10 +148,7 @@ Partial Public Class frmSurfaceEngine
         If panRegister.Visible = True Then Exit Sub
         Dim sR1 As String = ""
         Dim sUpDate As String
-        Dim iReturn As Short = 0
-        Dim sVer As String = ""
         Dim dVer As Date
-        sVer = BuildNo & " " & BuildDate
         sUpDate = ""
         UpdateChecks = UpdateChecks + 1
         Try
@@ -169,7 +166,7 @@ Partial Public Class frmSurfaceEngine
             tmrSEUpdate.Enabled = False
             sR1 = webSE.DocumentTitle
             sUpDate = Microsoft.VisualBasic.Right(sR1, 10)
-            dVer = Date.ParseExact(sUpDate, "dd/MM/yyyy", Globalization.DateTimeFormatInfo.InvariantInfo)
+            dVer = Date.ParseExact(sUpDate, StrFormat, Globalization.DateTimeFormatInfo.InvariantInfo)
             sR1 = Replace(sR1, "Update", "")
             sR1 = Trim(sR1)
             If BuildDate < dVer Then
@@ -261,8 +258,8 @@ Partial Public Class frmSurfaceEngine
         GetConvertionData()
     End Sub
     Private Sub GetConvertionData()
-        f1 = 0
-        f2 = 0
+        ConvertFactor = 0
+        ConvertOffset = 0
         Dim sSQL As String
         Dim oAdapt As New OleDb.OleDbDataAdapter()
         Dim oDT As New DataTable()
@@ -275,8 +272,8 @@ Partial Public Class frmSurfaceEngine
         oAdapt = New OleDb.OleDbDataAdapter(sSQL, oCN)
         oAdapt.SelectCommand.Parameters.AddWithValue("?", lstConvert.Text)
         oAdapt.Fill(oDT)
-        f1 = oDT.Rows(0)(0)
-        f2 = oDT.Rows(0)(1)
+        ConvertFactor = oDT.Rows(0)(0)
+        ConvertOffset = oDT.Rows(0)(1)
         oCN.Close()
         oCN.Dispose()
         iPos = InStr(lstConvert.Text, " to")
@@ -287,14 +284,14 @@ Partial Public Class frmSurfaceEngine
         Calculate()
     End Sub
     Private Sub Calculate()
-        If f1 = 0 Then
+        If ConvertFactor = 0 Then
             txtResult.Text = "0.0"
             Exit Sub
         End If
-        If f2 <= 0 Then
-            txtResult.Text = Format((Val(txtConvert.Text) + f2) * f1, "0.0####")
+        If ConvertOffset <= 0 Then
+            txtResult.Text = Format((Val(txtConvert.Text) + ConvertOffset) * ConvertFactor, "0.0####")
         Else
-            txtResult.Text = Format((Val(txtConvert.Text) * f1) + f2, "0.0####")
+            txtResult.Text = Format((Val(txtConvert.Text) * ConvertFactor) + ConvertOffset, "0.0####")
         End If
 
     End Sub
@@ -407,8 +404,8 @@ Partial Public Class frmSurfaceEngine
     Private Sub CalculateTankHeatLossBTU()
         Dim fWallFactor As Single = 100
         Dim fLidFactor As Single = 100
-        Dim fTransLidU As Single, fTransSideU As Single, fBTU As Single
-        Dim fKWHour As Single, fDegDif As Single, fRTC As Single, fATC As Single, fVol As Single
+        Dim fTransLidU As Single, fTransSideU As Single, fKW As Single
+        Dim fKWHour As Single, fDegDif As Single, fRkW As Single, fAKWh As Single, fVol As Single
         Dim sDecimal As String
         Dim fTransBTU As Single
         Dim fConvert As Single = 0.001
@@ -501,20 +498,20 @@ Partial Public Class frmSurfaceEngine
         If fKWHour < 100 Then sDecimal = "0.0#"
         If fKWHour < 10 Then sDecimal = "0.0##"
         txtKWh.Text = Format(fKWHour, sDecimal)
-        fATC = fKWHour + Val(txtTHL.Text)
-        fBTU = fATC / (tbrTime.Value / 60)
-        txtAKWh.Text = Format(fATC, sDecimal)
-        If fBTU >= 1000 Then sDecimal = "0"
-        If fBTU < 1000 Then sDecimal = "0.0"
-        If fBTU < 100 Then sDecimal = "0.0#"
-        If fBTU < 10 Then sDecimal = "0.0##"
-        txtKW.Text = Format(fBTU, sDecimal)
-        fRTC = Val(txtTHL.Text) * 1.15
-        If fRTC >= 1000 Then sDecimal = "0"
-        If fRTC < 1000 Then sDecimal = "0.0"
-        If fRTC < 100 Then sDecimal = "0.0#"
-        If fRTC < 10 Then sDecimal = "0.0##"
-        txtRkW.Text = Format(fRTC, sDecimal)
+        fAKWh = fKWHour + Val(txtTHL.Text)
+        fKW = fAKWh / (tbrTime.Value / 60)
+        txtAKWh.Text = Format(fAKWh, sDecimal)
+        If fKW >= 1000 Then sDecimal = "0"
+        If fKW < 1000 Then sDecimal = "0.0"
+        If fKW < 100 Then sDecimal = "0.0#"
+        If fKW < 10 Then sDecimal = "0.0##"
+        txtKW.Text = Format(fKW, sDecimal)
+        fRkW = Val(txtTHL.Text) * 1.15
+        If fRkW >= 1000 Then sDecimal = "0"
+        If fRkW < 1000 Then sDecimal = "0.0"
+        If fRkW < 100 Then sDecimal = "0.0#"
+        If fRkW < 10 Then sDecimal = "0.0##"
+        txtRkW.Text = Format(fRkW, sDecimal)
 
     End Sub
     Private Sub txtRTC_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRTC.KeyUp

@@ -21,7 +21,6 @@ Partial Public Class frmSurfaceEngine
         Dim strRecord As String = " WHERE ID=?"
         Dim SQLStg As String = "SELECT ID, PROCESS, SOLUTION, ELEMENT as Determine, METHOD_NO as Method, METHOD_TYPE as Type, METHOD, FORMULA, NOTES " _
             + "   FROM  CHEMICAL_ANALYSIS " + strRecord + " ORDER BY ELEMENT "
-        Dim QResults As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim cn As New OleDbConnection
         cn.ConnectionString = dbcs
@@ -62,7 +61,6 @@ Partial Public Class frmSurfaceEngine
         Try
             Dim SQLStg As String = "SELECT PARAGRAPH" _
                 + "    FROM  PROCESSES" + "  WHERE ID= ?" + " ORDER BY ID "
-            Dim QResults As New OleDbDataAdapter
             Dim dt As New DataTable
             Dim cn As New OleDbConnection
             cn.ConnectionString = dbcs

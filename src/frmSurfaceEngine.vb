@@ -22,7 +22,7 @@ Partial Public Class frmSurfaceEngine
     Dim LastUploadDate As Date = #12/12/2012#, UpdateChecks As Short = 0
     Dim ClientData As String = "", RegisteredUser As Boolean = False
 
-    Dim f1 As Single = 0.0, f2 As Single = 0.0, TankHeatLossBTU As Single = 0
+    Dim ConvertFactor As Single = 0.0, ConvertOffset As Single = 0.0, TankHeatLossBTU As Single = 0
 
     Dim StrFormat As String = "dd/MM/yyyy"
     Dim Element As String = "", SearchString As String = "", PrintString As String = ""
