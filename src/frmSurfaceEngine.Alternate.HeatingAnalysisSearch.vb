@@ -47,144 +47,144 @@ Partial Public Class frmSurfaceEngine
     End Sub
 
     Private Sub CalculateTankHeatLossBTU()
-        Dim MetalLiningBTUfactor As Single = 100
-        Dim MetalWallBTUfactor As Single = 100
-        Dim WallThicknessFactor As Single = 0.001
-        Dim fTANKHEATLOSSBTU As Single
-        Dim fTANKHEATLOSSkWfactor As Single
-        Dim CheckInterval As String
-        Dim fQKWh As Single
-        Dim fQKW As Single
+        Dim fWallFactor As Single = 100
+        Dim fLidFactor As Single = 100
+        Dim fConvert As Single = 0.001
+        Dim fTransBTU As Single
+        Dim fRkW As Single
+        Dim sDecimal As String
+        Dim fAKWh As Single
+        Dim fKW As Single
 
         ' Dimensions go to metres: mm × 0.001, or inches × 0.0254. Example: 1000 mm gives 1 m.
-        If radTIn.Checked = True Then WallThicknessFactor = 0.0254
+        If radTIn.Checked = True Then fConvert = 0.0254
 
         ' Each Case must match the combo item text exactly, spelling included. Text that matches
-        ' no Case keeps both factors at 100. The lining factor follows the build (metal single
+        ' no Case keeps both factors at 100. The wall factor follows the build (metal single
         ' skin 100, lined 90, plastic single skin 80, metal insulated 70, plastic insulated 60).
-        ' The wall factor follows the lid (none 100, metal 80, plastic 70, insulated 60).
+        ' The lid factor follows the lid (none 100, metal 80, plastic 70, insulated 60).
         Select Case cboTType.Text
             Case "Metal - Single Skin, no lid"
-                MetalWallBTUfactor = 100
-                MetalLiningBTUfactor = 100
+                fLidFactor = 100
+                fWallFactor = 100
             Case "Metal - Single Skin, with metal lid"
-                MetalWallBTUfactor = 80
-                MetalLiningBTUfactor = 100
+                fLidFactor = 80
+                fWallFactor = 100
             Case "Metal - Single Skin, with plastic lid"
-                MetalLiningBTUfactor = 100
-                MetalWallBTUfactor = 70
+                fWallFactor = 100
+                fLidFactor = 70
             Case "Metal - Single Skin, with insulated lid"
-                MetalWallBTUfactor = 60
-                MetalLiningBTUfactor = 100
+                fLidFactor = 60
+                fWallFactor = 100
 
             Case "Metal - Lined, no lid"
-                MetalWallBTUfactor = 100
-                MetalLiningBTUfactor = 90
+                fLidFactor = 100
+                fWallFactor = 90
             Case "Metal - Lined, with metal lid"
-                MetalWallBTUfactor = 80
-                MetalLiningBTUfactor = 90
+                fLidFactor = 80
+                fWallFactor = 90
             Case "Metal - Lined, with plastic lid"
-                MetalLiningBTUfactor = 90
-                MetalWallBTUfactor = 70
+                fWallFactor = 90
+                fLidFactor = 70
             Case "Metal - Lined, with insulated lid"
-                MetalWallBTUfactor = 60
-                MetalLiningBTUfactor = 90
+                fLidFactor = 60
+                fWallFactor = 90
 
             Case "Plasitc - Single Skin, no lid"
-                MetalLiningBTUfactor = 80
-                MetalWallBTUfactor = 100
+                fWallFactor = 80
+                fLidFactor = 100
             Case "Plasitc - Single Skin, with metal lid"
-                MetalLiningBTUfactor = 80
-                MetalWallBTUfactor = 80
+                fWallFactor = 80
+                fLidFactor = 80
             Case "Plasitc - Single Skin, with plastic lid"
-                MetalLiningBTUfactor = 80
-                MetalWallBTUfactor = 70
+                fWallFactor = 80
+                fLidFactor = 70
             Case "Plastic - Single Skin, with insulated lid"
-                MetalLiningBTUfactor = 80
-                MetalWallBTUfactor = 60
+                fWallFactor = 80
+                fLidFactor = 60
 
             Case "Metal - Insulated, no lid"
-                MetalLiningBTUfactor = 70
-                MetalWallBTUfactor = 100
+                fWallFactor = 70
+                fLidFactor = 100
             Case "Metal - Insulated, with metal lid"
-                MetalLiningBTUfactor = 70
-                MetalWallBTUfactor = 80
+                fWallFactor = 70
+                fLidFactor = 80
             Case "Metal - Insulated, with plastic lid"
-                MetalLiningBTUfactor = 70
-                MetalWallBTUfactor = 70
+                fWallFactor = 70
+                fLidFactor = 70
             Case "Metal - Insulated, with insulated lid"
-                MetalLiningBTUfactor = 70
-                MetalWallBTUfactor = 60
+                fWallFactor = 70
+                fLidFactor = 60
 
             Case "Plastic - Insulated, no lid"
-                MetalWallBTUfactor = 100
-                MetalLiningBTUfactor = 60
+                fLidFactor = 100
+                fWallFactor = 60
             Case "Plastic - Insulated, with metal lid"
-                MetalWallBTUfactor = 80
-                MetalLiningBTUfactor = 60
+                fLidFactor = 80
+                fWallFactor = 60
             Case "Plastic - Insulated, with plastic lid"
-                MetalLiningBTUfactor = 60
-                MetalWallBTUfactor = 70
+                fWallFactor = 60
+                fLidFactor = 70
             Case "Plastic - Insulated, with insulated lid"
-                MetalLiningBTUfactor = 60
-                MetalWallBTUfactor = 60
+                fWallFactor = 60
+                fLidFactor = 60
         End Select
 
-        Dim fDT As Single = Val(txtRTC.Text) - Val(txtADegC.Text)
+        Dim fDegDif As Single = Val(txtRTC.Text) - Val(txtADegC.Text)
         ' Litres are taken as kilograms of solution.
-        Dim fQkg As Single = Val(txtTLtr.Text)
+        Dim fVol As Single = Val(txtTLtr.Text)
         ' 4.2 per kg per degree, divided by 3600, gives kWh to raise the bath. Example: 1000 L
         ' heated by 40 degrees is 4.2 × 1000 × 40 / 3600 = 46.7 kWh.
-        Dim QKW As Single = 4.2 * fQkg * fDT / 3600
+        Dim fKWHour As Single = 4.2 * fVol * fDegDif / 3600
         ' Length × width, the top surface, is scaled by the lid factor.
-        Dim fLWALL As Single = Val(txtTL.Text) * WallThicknessFactor * (Val(txtTW.Text) * WallThicknessFactor) * MetalWallBTUfactor
-        ' Length × height plus width × height plus length × width, all scaled by the lining
+        Dim fTransLidU As Single = Val(txtTL.Text) * fConvert * (Val(txtTW.Text) * fConvert) * fLidFactor
+        ' Length × height plus width × height plus length × width, all scaled by the wall
         ' factor.
-        Dim fLinner As Single = ((Val(txtTL.Text) * WallThicknessFactor * (Val(txtTH.Text) * WallThicknessFactor) + Val(txtTW.Text) * WallThicknessFactor * (Val(txtTH.Text) * WallThicknessFactor)) * MetalLiningBTUfactor + Val(txtTL.Text) * WallThicknessFactor * (Val(txtTW.Text) * WallThicknessFactor) * MetalLiningBTUfactor)
+        Dim fTransSideU As Single = ((Val(txtTL.Text) * fConvert * (Val(txtTH.Text) * fConvert) + Val(txtTW.Text) * fConvert * (Val(txtTH.Text) * fConvert)) * fWallFactor + Val(txtTL.Text) * fConvert * (Val(txtTW.Text) * fConvert) * fWallFactor)
         ' Worked example for a 1 m cube, single-skin metal, no lid, 40 degree rise: top 1 × 100 =
         ' 100, sides and base (1 + 1) × 100 + 1 × 100 = 300, so (100 + 300) × 40 × 0.000155 =
         ' 2.48.
-        fTANKHEATLOSSBTU = (fLWALL + fLinner) * fDT * 0.000155
+        fTransBTU = (fTransLidU + fTransSideU) * fDegDif * 0.000155
 
         ' The tests run from the largest threshold to the smallest, so the last true one wins.
         ' Smaller values get more decimals, up to four below 1.
-        CheckInterval = "0.0"
-        If fTANKHEATLOSSBTU >= 100 Then CheckInterval = "0.0"
-        If fTANKHEATLOSSBTU < 100 Then CheckInterval = "0.0#"
-        If fTANKHEATLOSSBTU < 10 Then CheckInterval = "0.0##"
-        If fTANKHEATLOSSBTU < 1 Then CheckInterval = "0.0###"
-        txtTHL.Text = Format(fTANKHEATLOSSBTU, CheckInterval)
+        sDecimal = "0.0"
+        If fTransBTU >= 100 Then sDecimal = "0.0"
+        If fTransBTU < 100 Then sDecimal = "0.0#"
+        If fTransBTU < 10 Then sDecimal = "0.0##"
+        If fTransBTU < 1 Then sDecimal = "0.0###"
+        txtTHL.Text = Format(fTransBTU, sDecimal)
 
         ' At or above 1000 no decimals are shown; below 10, up to three.
-        If QKW >= 1000 Then CheckInterval = "0"
-        If QKW < 1000 Then CheckInterval = "0.0"
-        If QKW < 100 Then CheckInterval = "0.0#"
-        If QKW < 10 Then CheckInterval = "0.0##"
-        txtKWh.Text = Format(QKW, CheckInterval)
+        If fKWHour >= 1000 Then sDecimal = "0"
+        If fKWHour < 1000 Then sDecimal = "0.0"
+        If fKWHour < 100 Then sDecimal = "0.0#"
+        If fKWHour < 10 Then sDecimal = "0.0##"
+        txtKWh.Text = Format(fKWHour, sDecimal)
 
-        ' This adds the displayed, rounded heat loss read back from txtTHL, not fTANKHEATLOSSBTU
+        ' This adds the displayed, rounded heat loss read back from txtTHL, not fTransBTU
         ' itself. Example: 46.7 + 2.48 = 49.18 kWh.
-        fQKWh = QKW + Val(txtTHL.Text)
+        fAKWh = fKWHour + Val(txtTHL.Text)
         ' tbrTime is in minutes, so /60 gives hours. Example: 49.18 kWh over 120 minutes is 24.6
-        ' kW. At 0 minutes the Single division gives Infinity, or NaN when fQKWh is also 0, and no
+        ' kW. At 0 minutes the Single division gives Infinity, or NaN when fAKWh is also 0, and no
         ' exception is raised.
-        fQKW = fQKWh / (tbrTime.Value / 60)
-        ' This uses the format chosen from QKW, not one worked out from fQKWh.
-        txtAKWh.Text = Format(fQKWh, CheckInterval)
+        fKW = fAKWh / (tbrTime.Value / 60)
+        ' This uses the format chosen from fKWHour, not one worked out from fAKWh.
+        txtAKWh.Text = Format(fAKWh, sDecimal)
 
-        If fQKW >= 1000 Then CheckInterval = "0"
-        If fQKW < 1000 Then CheckInterval = "0.0"
-        If fQKW < 100 Then CheckInterval = "0.0#"
-        If fQKW < 10 Then CheckInterval = "0.0##"
-        txtKW.Text = Format(fQKW, CheckInterval)
+        If fKW >= 1000 Then sDecimal = "0"
+        If fKW < 1000 Then sDecimal = "0.0"
+        If fKW < 100 Then sDecimal = "0.0#"
+        If fKW < 10 Then sDecimal = "0.0##"
+        txtKW.Text = Format(fKW, sDecimal)
 
         ' Example: a heat loss of 2.48 × 1.15 gives 2.852.
-        fTANKHEATLOSSkWfactor = Val(txtTHL.Text) * 1.15
-        If fTANKHEATLOSSkWfactor >= 1000 Then CheckInterval = "0"
-        If fTANKHEATLOSSkWfactor < 1000 Then CheckInterval = "0.0"
-        If fTANKHEATLOSSkWfactor < 100 Then CheckInterval = "0.0#"
-        If fTANKHEATLOSSkWfactor < 10 Then CheckInterval = "0.0##"
-        txtRkW.Text = Format(fTANKHEATLOSSkWfactor, CheckInterval)
+        fRkW = Val(txtTHL.Text) * 1.15
+        If fRkW >= 1000 Then sDecimal = "0"
+        If fRkW < 1000 Then sDecimal = "0.0"
+        If fRkW < 100 Then sDecimal = "0.0#"
+        If fRkW < 10 Then sDecimal = "0.0##"
+        txtRkW.Text = Format(fRkW, sDecimal)
 
     End Sub
 

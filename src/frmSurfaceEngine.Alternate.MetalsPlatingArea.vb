@@ -24,7 +24,6 @@ Partial Public Class frmSurfaceEngine
             "FROM  PLATING_SOLUTION  " & _
             "WHERE TYPE=?"
 
-        Dim da As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim cn As New OleDbConnection
         cn.ConnectionString = dbcs
@@ -105,7 +104,6 @@ Partial Public Class frmSurfaceEngine
             "NOTES  " & _
             "FROM  METAL  " & _
             "ORDER BY METAL"
-        Dim da As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim cn As New OleDbConnection
         cn.ConnectionString = dbcs
@@ -178,7 +176,6 @@ Partial Public Class frmSurfaceEngine
             "FROM  METAL  " & _
             "WHERE METAL=?"
 
-        Dim da As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim cn As New OleDbConnection
         cn.ConnectionString = dbcs
@@ -209,7 +206,6 @@ Partial Public Class frmSurfaceEngine
             "STATEMENT  " & _
             "FROM  PHRASES  " & _
             "ORDER BY ID"
-        Dim da As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim cn As New OleDbConnection
         cn.ConnectionString = dbcs
@@ -245,7 +241,6 @@ Partial Public Class frmSurfaceEngine
             "FROM  METAL  " & _
             "WHERE METAL=?"
 
-        Dim da As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim cn As New OleDbConnection
         cn.ConnectionString = dbcs
@@ -286,7 +281,6 @@ Partial Public Class frmSurfaceEngine
             " PLATING_SOLUTION S " & _
             " WHERE E.METAL_ID=" & PlateMetalID & " AND S.EP_ID=E.ID "
 
-        Dim da As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim cn As New OleDbConnection
         cn.ConnectionString = dbcs
@@ -339,7 +333,6 @@ Partial Public Class frmSurfaceEngine
             "ELECTROPLATE E  " & _
             "WHERE E.ID=P.EP_ID AND P.TYPE=? AND E.METAL_ID=?"
 
-        Dim da As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim cn As New OleDbConnection
         cn.ConnectionString = dbcs
@@ -374,9 +367,9 @@ Partial Public Class frmSurfaceEngine
     Private Sub CalculateShape()
         ' Val returns 0 for blank or non-numeric text and reads only the leading number, always
         ' with "." as the decimal point. "12.5mm" gives 12.5.
-        Dim X As Single = CSng(Val(txtX.Text))
-        Dim Y As Single = CSng(Val(txtY.Text))
-        Dim Z As Single = CSng(Val(txtZ.Text))
+        Dim X As Single = Val(txtX.Text)
+        Dim Y As Single = Val(txtY.Text)
+        Dim Z As Single = Val(txtZ.Text)
         Dim sqmm As Single = 0
         Dim cumm As Single = 0
         Dim multiplier As Single = 1.0F

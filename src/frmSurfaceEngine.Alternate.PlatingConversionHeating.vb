@@ -116,7 +116,6 @@ Partial Public Class frmSurfaceEngine
             "FROM  ELEMENTS  " &
             "WHERE X=" & Val(txtX1.Text) & " AND Y=" & Val(txtY1.Text)
 
-        Dim adapter As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim DbC As New OleDbConnection
 
@@ -131,23 +130,23 @@ Partial Public Class frmSurfaceEngine
             lblHoverOver.Visible = False
             lblElement.Text = UCase(dt.Rows(0).Item(1) + "")
 
-            Dim e As String = ""
-            e = "Atomic No.: " & dt.Rows(0).Item(2) & vbNewLine
-            e = e & "Symbol: " & dt.Rows(0).Item(3) & vbNewLine
-            e = e & "Group No.: " & dt.Rows(0).Item(4) & vbNewLine
-            e = e & "Period No.: " & dt.Rows(0).Item(5) & vbNewLine
-            e = e & "Atomic Mass: " & dt.Rows(0).Item(6) & vbNewLine
-            e = e & "Density: " & dt.Rows(0).Item(10) & " g/ml"
+            Dim data As String = ""
+            data = "Atomic No.: " & dt.Rows(0).Item(2) & vbNewLine
+            data = data & "Symbol: " & dt.Rows(0).Item(3) & vbNewLine
+            data = data & "Group No.: " & dt.Rows(0).Item(4) & vbNewLine
+            data = data & "Period No.: " & dt.Rows(0).Item(5) & vbNewLine
+            data = data & "Atomic Mass: " & dt.Rows(0).Item(6) & vbNewLine
+            data = data & "Density: " & dt.Rows(0).Item(10) & " g/ml"
 
-            lblElementData1.Text = e
+            lblElementData1.Text = data
 
-            e = ""
-            e = e & "Melting Point: " & dt.Rows(0).Item(7) & " °C" & vbNewLine
-            e = e & "Boiling Point: " & dt.Rows(0).Item(8) & " °C" & vbNewLine
-            e = e & "Crystal: " & dt.Rows(0).Item(11) & vbNewLine & vbNewLine
-            e = e & "CAS No.: " & dt.Rows(0).Item(12) & vbNewLine
+            data = ""
+            data = data & "Melting Point: " & dt.Rows(0).Item(7) & " °C" & vbNewLine
+            data = data & "Boiling Point: " & dt.Rows(0).Item(8) & " °C" & vbNewLine
+            data = data & "Crystal: " & dt.Rows(0).Item(11) & vbNewLine & vbNewLine
+            data = data & "CAS No.: " & dt.Rows(0).Item(12) & vbNewLine
 
-            lblElementData2.Text = e
+            lblElementData2.Text = data
             panPeriodic.Cursor = Cursors.Hand
         Else
             lblElement.Text = ""
@@ -215,35 +214,35 @@ Partial Public Class frmSurfaceEngine
         If Val(txtSAdm.Text) <= 0 Then
         ElseIf Val(txtThM.Text) <= 0 Then
         Else
-            Dim g As Single = Val(txtSAdm.Text) * Val(txtThM.Text) * Val(txtDensity.Text) * 0.00001
+            Dim DWg As Single = Val(txtSAdm.Text) * Val(txtThM.Text) * Val(txtDensity.Text) * 0.00001
 
-            Dim lgms As Integer = 1
-            If g < 0.1 Then
-                lgms = 1000
+            Dim DWgInt As Integer = 1
+            If DWg < 0.1 Then
+                DWgInt = 1000
                 lblDWg.Text = "mg"
             Else
-                lgms = 1
+                DWgInt = 1
                 lblDWg.Text = "g"
             End If
 
-            Dim f As Single = 96485.336
+            Dim chrg As Single = 96485.336
 
-            Dim ee As Single = g * Val(txtValency.Text) * f / Val(txtAtWt.Text)
-            ee = ee * (100 / Val(txtCCE.Text))
+            Dim amp As Single = DWg * Val(txtValency.Text) * chrg / Val(txtAtWt.Text)
+            amp = amp * (100 / Val(txtCCE.Text))
 
-            ee = ee / 3.6
-            ee = Int(ee)
-            ee = ee / 1000
+            amp = amp / 3.6
+            amp = Int(amp)
+            amp = amp / 1000
 
-            txtAh.Text = Format(ee, "0.0####")
-            g = g * lgms
-            txtDepositWt.Text = Format(g, "0.0#####")
+            txtAh.Text = Format(amp, "0.0####")
+            DWg = DWg * DWgInt
+            txtDepositWt.Text = Format(DWg, "0.0#####")
 
             txtReqA.Text = Format(Val(txtSAdm.Text) * Val(txtAdm.Text), "0.0###")
 
             Try
-                Dim ts As TimeSpan = TimeSpan.FromMinutes((Val(txtAh.Text) * 60) / Val(txtReqA.Text))
-                txtPlateTime.Text = $"{Int(ts.TotalHours)}:{ts.Minutes:00}:{ts.Seconds:00}"
+                Dim span As TimeSpan = TimeSpan.FromMinutes((Val(txtAh.Text) * 60) / Val(txtReqA.Text))
+                txtPlateTime.Text = $"{Int(span.TotalHours)}:{span.Minutes:00}:{span.Seconds:00}"
             Catch ex As Exception
                 txtPlateTime.Text = "0:00:00"
             End Try
@@ -553,7 +552,6 @@ Partial Public Class frmSurfaceEngine
 
         Dim s As String = "SELECT  FORMULA, FORM2  FROM  CONVERSION WHERE CONVERT=?"
 
-        Dim adapter As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim DbC As New OleDbConnection
 
@@ -606,7 +604,6 @@ Partial Public Class frmSurfaceEngine
 
         Dim s As String = "SELECT  ID FROM  CLASS WHERE CLASS=?"
 
-        Dim adapter As New OleDbDataAdapter
         Dim dt As New DataTable
         Dim DbC As New OleDbConnection
 
@@ -662,28 +659,28 @@ Partial Public Class frmSurfaceEngine
     End Sub
 
     Private Sub CalculateVolume()
-        Dim u As Single = 0.01
+        Dim fConvert As Single = 0.01
 
         If radTIn.Checked Then
-            u = 0.254
+            fConvert = 0.254
         End If
 
-        Dim v As Single = Val(txtTL.Text) * u * (Val(txtTW.Text) * u) * ((Val(txtTH.Text) - Val(txtTLevel.Text)) * u)
+        Dim fThisvol As Single = Val(txtTL.Text) * fConvert * (Val(txtTW.Text) * fConvert) * ((Val(txtTH.Text) - Val(txtTLevel.Text)) * fConvert)
 
-        If v < 0 Then
-            v = 0
+        If fThisvol < 0 Then
+            fThisvol = 0
         End If
 
-        Dim ff As String = "0.0"
+        Dim sDecimal As String = "0.0"
 
-        If v >= 1000 Then ff = "0"
-        If v < 1000 Then ff = "0.0"
-        If v < 100 Then ff = "0.00"
-        If v < 10 Then ff = "0.000"
+        If fThisvol >= 1000 Then sDecimal = "0"
+        If fThisvol < 1000 Then sDecimal = "0.0"
+        If fThisvol < 100 Then sDecimal = "0.00"
+        If fThisvol < 10 Then sDecimal = "0.000"
 
-        txtTLtr.Text = Format(v, ff)
-        txtTUKg.Text = Format(v * 0.219969, ff)
-        txtTUSg.Text = Format(v * 0.264172, ff)
+        txtTLtr.Text = Format(fThisvol, sDecimal)
+        txtTUKg.Text = Format(fThisvol * 0.219969, sDecimal)
+        txtTUSg.Text = Format(fThisvol * 0.264172, sDecimal)
 
         CalculateTankHeatLossBTU()
     End Sub
