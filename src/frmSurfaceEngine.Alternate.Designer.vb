@@ -1132,10 +1132,10 @@ Partial Class frmSurfaceEngine
         Me.txtLtr.Name = "txtLtr"
         Me.txtLtr.Size = New System.Drawing.Size(159, 26)
         Me.txtLtr.TabIndex = 24
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
+        Me.InitializeMetalsSolutionsElements()
+        Me.InitializePlatingAboutRiskConversion()
+        Me.InitializeRegisterHeatingAnalysis()
+        Me.InitializeFinishingSearch()
     End Sub
 
 End Class

@@ -942,11 +942,11 @@ Partial Class frmSurfaceEngine
         Me.txtCuFt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtCuFt.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtCuFt.ForeColor = System.Drawing.Color.Black
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
+        Me.InitializeMetalsSolutionsElements()
+        Me.InitializePlatingMenuAbout()
+        Me.InitializeRiskConversionRegisterHeating()
+        Me.InitializeHeatingAnalysisFinishingSearch()
+        Me.InitializeSearchGridForm()
     End Sub
 
 End Class
