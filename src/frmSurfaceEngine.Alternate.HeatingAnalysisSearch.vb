@@ -607,7 +607,6 @@ Partial Public Class frmSurfaceEngine
             txtSubjectData.Text = dbTable.Rows(0).Item(0) + ""
 
             dbConn.Close()
-            dbConn.Dispose()
 
         Catch ex As Exception
 

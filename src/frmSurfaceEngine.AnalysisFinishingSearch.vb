@@ -298,7 +298,6 @@ Partial Public Class frmSurfaceEngine
             ' Only the first row is used, since ID selects a single subject.
             txtSubjectData.Text = DATA_DataTable.Rows(0).Item(0) + ""
             DATA_Connection.Close()
-            DATA_Connection.Dispose()
         Catch ex As Exception
 
         Finally
